@@ -481,6 +481,13 @@ ende:
     End Sub
 
 
+    ''' <summary>
+    ''' Sends a number as the two hex bytes that the form above takes: high byte, then low byte.
+    ''' </summary>
+    Private Sub WriteParameterW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal Wert As Integer)
+        WriteParameterW(Adresse, Subadresse, Hex((Wert >> 8) And &HFF), Hex(Wert And &HFF))
+    End Sub
+
 #Region "Steuerwort / Status"
     Private WithEvents ControlWord As New STW(True)
     Private NormalInterval As Integer = 500

@@ -110,7 +110,7 @@ Partial Public Class frm_WelletraTool
     ''' No type is given, so this field is Object. A number stored here is boxed, and arithmetic or
     ''' comparison on it is late-bound.
     ''' </summary>
-    Dim Serial_Time_Out_Time
+    Dim Serial_Time_Out_Time = 3
 
     ''' <summary>
     ''' In a VB.NET declaration list the As clause applies to every name, so all four are Integer
