@@ -343,7 +343,7 @@ ende:
 
             L17 = L2 Xor L3 Xor L4 Xor L5 Xor L6 Xor L7 Xor L8 Xor L9 Xor L10 Xor L11 Xor L12 Xor L13 Xor L14 Xor L15 Xor L16
 
-            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(15) = Prüfsumme)
+            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(15) = Prüfsumme) And sp_ComConnection.IsOpen = True
                 For j = 0 To 10
                     i = i + 1
                     i = i + 25
@@ -444,7 +444,7 @@ ende:
 
             L15 = L2 Xor L3 Xor L4 Xor L5 Xor L6 Xor L7 Xor L8 Xor L9 Xor L10 Xor L11 Xor L12 Xor L13 Xor L14
 
-            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(13) = Prüfsumme)
+            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(13) = Prüfsumme) And sp_ComConnection.IsOpen = True
                 For j = 0 To 10
                     i = i + 1
                     i = i + 25

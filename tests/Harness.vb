@@ -72,21 +72,23 @@ End Module
 Class DriveLine
     Implements IDisposable
 
-    Public ReadOnly Port As String
+    Public ReadOnly Port, FarEnd As String
     ReadOnly socat, drive As Process
     ReadOnly output As New Text.StringBuilder()
+    Shared ReadOnly Folder As String = IO.Path.GetDirectoryName(GetType(DriveLine).Assembly.Location)
 
     Sub New(ByVal ParamArray extraLines() As String)
         Dim name As String = IO.Path.Combine(IO.Path.GetTempPath(), "tordario-test-" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Port = name & "-tool"
+        FarEnd = name & "-drive"
         Dim data As String = name & ".dat"
-        IO.File.WriteAllLines(data, IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "drive.dat")).Concat(extraLines))
+        IO.File.WriteAllLines(data, IO.File.ReadAllLines(IO.Path.Combine(Folder, "drive.dat")).Concat(extraLines))
         socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & name & "-drive") With {.UseShellExecute = False})
         Dim waited As Integer = 0
         Do Until (IO.File.Exists(Port) And IO.File.Exists(name & "-drive")) Or waited > 100
             Threading.Thread.Sleep(50) : waited += 1
         Loop
-        drive = New Process() With {.StartInfo = New ProcessStartInfo("mono", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Drive.exe") & " " & name & "-drive " & data) With {
+        drive = New Process() With {.StartInfo = New ProcessStartInfo("mono", IO.Path.Combine(Folder, "Drive.exe") & " " & name & "-drive " & data) With {
             .UseShellExecute = False, .RedirectStandardOutput = True}}
         AddHandler drive.OutputDataReceived, Sub(s, e)
                                                  SyncLock output
