@@ -9,6 +9,8 @@ Public Class StartTests
             Assert.Equal({"pg_Connection", "pg_CustomerSettings", "pg_CustomerAdvancedSettings", "pg_Errors", "pg_Help"},
                          form.tab_Main.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name).ToArray())
             ' No option is checked at start, so Load hid each option's controls.
+            form.tab_Main.SelectedIndex = 1
+            Assert.True(form.nud_PME_Pos_Eingefahren.Visible)
             Assert.False(form.nud_PME_Beschleunigung.Visible)
             Assert.False(form.btnJogLeft_slow.Visible)
             Assert.True(form.btnJogLeft.Visible)
