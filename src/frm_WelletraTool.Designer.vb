@@ -1290,7 +1290,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_dataset
         '
-        Me.lbl_dataset.AutoSize = True
         Me.lbl_dataset.Location = New System.Drawing.Point(6, 6)
         Me.lbl_dataset.Name = "lbl_dataset"
         Me.lbl_dataset.Size = New System.Drawing.Size(150, 20)
@@ -1298,7 +1297,6 @@ Partial Class frm_WelletraTool
         '
         'lb_password
         '
-        Me.lb_password.AutoSize = True
         Me.lb_password.Location = New System.Drawing.Point(162, 6)
         Me.lb_password.Name = "lb_password"
         Me.lb_password.Size = New System.Drawing.Size(150, 20)
@@ -1312,7 +1310,6 @@ Partial Class frm_WelletraTool
         '
         'lb_company_Name
         '
-        Me.lb_company_Name.AutoSize = True
         Me.lb_company_Name.Location = New System.Drawing.Point(394, 6)
         Me.lb_company_Name.Name = "lb_company_Name"
         Me.lb_company_Name.Size = New System.Drawing.Size(150, 20)
@@ -1334,7 +1331,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_type_of_FC
         '
-        Me.lbl_type_of_FC.AutoSize = True
         Me.lbl_type_of_FC.Location = New System.Drawing.Point(6, 32)
         Me.lbl_type_of_FC.Name = "lbl_type_of_FC"
         Me.lbl_type_of_FC.Size = New System.Drawing.Size(150, 20)
@@ -1348,7 +1344,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_pol_number
         '
-        Me.lbl_pol_number.AutoSize = True
         Me.lbl_pol_number.Location = New System.Drawing.Point(6, 6)
         Me.lbl_pol_number.Name = "lbl_pol_number"
         Me.lbl_pol_number.Size = New System.Drawing.Size(150, 20)
@@ -1370,7 +1365,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos2
         '
-        Me.lbl_PME_Pos2.AutoSize = True
         Me.lbl_PME_Pos2.Location = New System.Drawing.Point(344, 6)
         Me.lbl_PME_Pos2.Name = "lbl_PME_Pos2"
         Me.lbl_PME_Pos2.Size = New System.Drawing.Size(150, 20)
@@ -1397,7 +1391,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos1
         '
-        Me.lbl_PME_Pos1.AutoSize = True
         Me.lbl_PME_Pos1.Location = New System.Drawing.Point(6, 32)
         Me.lbl_PME_Pos1.Name = "lbl_PME_Pos1"
         Me.lbl_PME_Pos1.Size = New System.Drawing.Size(150, 20)
@@ -1421,7 +1414,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos8
         '
-        Me.lbl_PME_Pos8.AutoSize = True
         Me.lbl_PME_Pos8.Location = New System.Drawing.Point(324, 32)
         Me.lbl_PME_Pos8.Name = "lbl_PME_Pos8"
         Me.lbl_PME_Pos8.Size = New System.Drawing.Size(150, 20)
@@ -1448,7 +1440,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_max_Pos
         '
-        Me.lbl_ParA_max_Pos.AutoSize = True
         Me.lbl_ParA_max_Pos.Location = New System.Drawing.Point(6, 58)
         Me.lbl_ParA_max_Pos.Name = "lbl_ParA_max_Pos"
         Me.lbl_ParA_max_Pos.Size = New System.Drawing.Size(150, 20)
@@ -1463,7 +1454,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_min_Pos
         '
-        Me.lbl_ParA_min_Pos.AutoSize = True
         Me.lbl_ParA_min_Pos.Location = New System.Drawing.Point(238, 58)
         Me.lbl_ParA_min_Pos.Name = "lbl_ParA_min_Pos"
         Me.lbl_ParA_min_Pos.Size = New System.Drawing.Size(150, 20)
@@ -1478,7 +1468,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos7
         '
-        Me.lbl_PME_Pos7.AutoSize = True
         Me.lbl_PME_Pos7.Location = New System.Drawing.Point(470, 58)
         Me.lbl_PME_Pos7.Name = "lbl_PME_Pos7"
         Me.lbl_PME_Pos7.Size = New System.Drawing.Size(150, 20)
@@ -1505,7 +1494,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos6
         '
-        Me.lbl_PME_Pos6.AutoSize = True
         Me.lbl_PME_Pos6.Location = New System.Drawing.Point(6, 84)
         Me.lbl_PME_Pos6.Name = "lbl_PME_Pos6"
         Me.lbl_PME_Pos6.Size = New System.Drawing.Size(150, 20)
@@ -1532,7 +1520,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos4
         '
-        Me.lbl_PME_Pos4.AutoSize = True
         Me.lbl_PME_Pos4.Location = New System.Drawing.Point(324, 84)
         Me.lbl_PME_Pos4.Name = "lbl_PME_Pos4"
         Me.lbl_PME_Pos4.Size = New System.Drawing.Size(150, 20)
@@ -1573,7 +1560,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Poti_Einstellung2
         '
-        Me.lbl_PME_Poti_Einstellung2.AutoSize = True
         Me.lbl_PME_Poti_Einstellung2.Location = New System.Drawing.Point(6, 110)
         Me.lbl_PME_Poti_Einstellung2.Name = "lbl_PME_Poti_Einstellung2"
         Me.lbl_PME_Poti_Einstellung2.Size = New System.Drawing.Size(150, 20)
@@ -1588,7 +1574,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Verzoegerung
         '
-        Me.lbl_PME_Verzoegerung.AutoSize = True
         Me.lbl_PME_Verzoegerung.Location = New System.Drawing.Point(238, 110)
         Me.lbl_PME_Verzoegerung.Name = "lbl_PME_Verzoegerung"
         Me.lbl_PME_Verzoegerung.Size = New System.Drawing.Size(150, 20)
@@ -1612,7 +1597,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Beschleunigung
         '
-        Me.lbl_PME_Beschleunigung.AutoSize = True
         Me.lbl_PME_Beschleunigung.Location = New System.Drawing.Point(556, 110)
         Me.lbl_PME_Beschleunigung.Name = "lbl_PME_Beschleunigung"
         Me.lbl_PME_Beschleunigung.Size = New System.Drawing.Size(150, 20)
@@ -1636,7 +1620,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Poti_Einstellung
         '
-        Me.lbl_PME_Poti_Einstellung.AutoSize = True
         Me.lbl_PME_Poti_Einstellung.Location = New System.Drawing.Point(6, 136)
         Me.lbl_PME_Poti_Einstellung.Name = "lbl_PME_Poti_Einstellung"
         Me.lbl_PME_Poti_Einstellung.Size = New System.Drawing.Size(150, 20)
@@ -1651,7 +1634,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_max_frequenz
         '
-        Me.lbl_PME_max_frequenz.AutoSize = True
         Me.lbl_PME_max_frequenz.Location = New System.Drawing.Point(238, 136)
         Me.lbl_PME_max_frequenz.Name = "lbl_PME_max_frequenz"
         Me.lbl_PME_max_frequenz.Size = New System.Drawing.Size(150, 20)
@@ -1675,7 +1657,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Rueckmeldung_Ausgefahren
         '
-        Me.lbl_PME_Rueckmeldung_Ausgefahren.AutoSize = True
         Me.lbl_PME_Rueckmeldung_Ausgefahren.Location = New System.Drawing.Point(556, 136)
         Me.lbl_PME_Rueckmeldung_Ausgefahren.Name = "lbl_PME_Rueckmeldung_Ausgefahren"
         Me.lbl_PME_Rueckmeldung_Ausgefahren.Size = New System.Drawing.Size(150, 20)
@@ -1699,7 +1680,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Rueckmeldung_Eingefahren
         '
-        Me.lbl_PME_Rueckmeldung_Eingefahren.AutoSize = True
         Me.lbl_PME_Rueckmeldung_Eingefahren.Location = New System.Drawing.Point(6, 162)
         Me.lbl_PME_Rueckmeldung_Eingefahren.Name = "lbl_PME_Rueckmeldung_Eingefahren"
         Me.lbl_PME_Rueckmeldung_Eingefahren.Size = New System.Drawing.Size(150, 20)
@@ -1723,7 +1703,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos_Ausgefahren
         '
-        Me.lbl_PME_Pos_Ausgefahren.AutoSize = True
         Me.lbl_PME_Pos_Ausgefahren.Location = New System.Drawing.Point(324, 162)
         Me.lbl_PME_Pos_Ausgefahren.Name = "lbl_PME_Pos_Ausgefahren"
         Me.lbl_PME_Pos_Ausgefahren.Size = New System.Drawing.Size(150, 20)
@@ -1747,7 +1726,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pos_Eingefahren
         '
-        Me.lbl_PME_Pos_Eingefahren.AutoSize = True
         Me.lbl_PME_Pos_Eingefahren.Location = New System.Drawing.Point(6, 188)
         Me.lbl_PME_Pos_Eingefahren.Name = "lbl_PME_Pos_Eingefahren"
         Me.lbl_PME_Pos_Eingefahren.Size = New System.Drawing.Size(150, 20)
@@ -1771,7 +1749,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_max_Geschwindigkeit
         '
-        Me.lbl_PME_max_Geschwindigkeit.AutoSize = True
         Me.lbl_PME_max_Geschwindigkeit.Location = New System.Drawing.Point(324, 188)
         Me.lbl_PME_max_Geschwindigkeit.Name = "lbl_PME_max_Geschwindigkeit"
         Me.lbl_PME_max_Geschwindigkeit.Size = New System.Drawing.Size(150, 20)
@@ -1779,7 +1756,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CS_comment_min_Pos
         '
-        Me.lbl_CS_comment_min_Pos.AutoSize = True
         Me.lbl_CS_comment_min_Pos.Location = New System.Drawing.Point(480, 188)
         Me.lbl_CS_comment_min_Pos.Name = "lbl_CS_comment_min_Pos"
         Me.lbl_CS_comment_min_Pos.Size = New System.Drawing.Size(150, 20)
@@ -1787,7 +1763,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CS_comment_max_Pos
         '
-        Me.lbl_CS_comment_max_Pos.AutoSize = True
         Me.lbl_CS_comment_max_Pos.Location = New System.Drawing.Point(6, 214)
         Me.lbl_CS_comment_max_Pos.Name = "lbl_CS_comment_max_Pos"
         Me.lbl_CS_comment_max_Pos.Size = New System.Drawing.Size(150, 20)
@@ -1811,7 +1786,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CustomerSettings
         '
-        Me.lbl_CustomerSettings.AutoSize = True
         Me.lbl_CustomerSettings.Location = New System.Drawing.Point(334, 214)
         Me.lbl_CustomerSettings.Name = "lbl_CustomerSettings"
         Me.lbl_CustomerSettings.Size = New System.Drawing.Size(150, 20)
@@ -1819,7 +1793,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_max_Force
         '
-        Me.lbl_PME_max_Force.AutoSize = True
         Me.lbl_PME_max_Force.Location = New System.Drawing.Point(490, 214)
         Me.lbl_PME_max_Force.Name = "lbl_PME_max_Force"
         Me.lbl_PME_max_Force.Size = New System.Drawing.Size(150, 20)
@@ -1860,7 +1833,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_frequecy_retracted_position
         '
-        Me.lbl_frequecy_retracted_position.AutoSize = True
         Me.lbl_frequecy_retracted_position.Location = New System.Drawing.Point(6, 240)
         Me.lbl_frequecy_retracted_position.Name = "lbl_frequecy_retracted_position"
         Me.lbl_frequecy_retracted_position.Size = New System.Drawing.Size(150, 20)
@@ -1887,7 +1859,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_frequecy_extended_position
         '
-        Me.lbl_frequecy_extended_position.AutoSize = True
         Me.lbl_frequecy_extended_position.Location = New System.Drawing.Point(324, 240)
         Me.lbl_frequecy_extended_position.Name = "lbl_frequecy_extended_position"
         Me.lbl_frequecy_extended_position.Size = New System.Drawing.Size(150, 20)
@@ -1896,7 +1867,6 @@ Partial Class frm_WelletraTool
         '
         'lb_2Speed
         '
-        Me.lb_2Speed.AutoSize = True
         Me.lb_2Speed.Location = New System.Drawing.Point(480, 240)
         Me.lb_2Speed.Name = "lb_2Speed"
         Me.lb_2Speed.Size = New System.Drawing.Size(150, 20)
@@ -1911,7 +1881,6 @@ Partial Class frm_WelletraTool
         '
         'Lbl_IW_PME_Real_Frequency_Less_than_Programmed
         '
-        Me.Lbl_IW_PME_Real_Frequency_Less_than_Programmed.AutoSize = True
         Me.Lbl_IW_PME_Real_Frequency_Less_than_Programmed.Location = New System.Drawing.Point(6, 266)
         Me.Lbl_IW_PME_Real_Frequency_Less_than_Programmed.Name = "Lbl_IW_PME_Real_Frequency_Less_than_Programmed"
         Me.Lbl_IW_PME_Real_Frequency_Less_than_Programmed.Size = New System.Drawing.Size(150, 20)
@@ -1933,7 +1902,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Comment_value_rotation_1
         '
-        Me.lbl_Comment_value_rotation_1.AutoSize = True
         Me.lbl_Comment_value_rotation_1.Location = New System.Drawing.Point(6, 6)
         Me.lbl_Comment_value_rotation_1.Name = "lbl_Comment_value_rotation_1"
         Me.lbl_Comment_value_rotation_1.Size = New System.Drawing.Size(150, 20)
@@ -1941,7 +1909,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Comment_value_rotation_0
         '
-        Me.lbl_Comment_value_rotation_0.AutoSize = True
         Me.lbl_Comment_value_rotation_0.Location = New System.Drawing.Point(162, 6)
         Me.lbl_Comment_value_rotation_0.Name = "lbl_Comment_value_rotation_0"
         Me.lbl_Comment_value_rotation_0.Size = New System.Drawing.Size(150, 20)
@@ -1949,7 +1916,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Comment_value_Range_Aout_1
         '
-        Me.lbl_Comment_value_Range_Aout_1.AutoSize = True
         Me.lbl_Comment_value_Range_Aout_1.Location = New System.Drawing.Point(318, 6)
         Me.lbl_Comment_value_Range_Aout_1.Name = "lbl_Comment_value_Range_Aout_1"
         Me.lbl_Comment_value_Range_Aout_1.Size = New System.Drawing.Size(150, 20)
@@ -1957,7 +1923,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Comment_value_Range_Aout_0
         '
-        Me.lbl_Comment_value_Range_Aout_0.AutoSize = True
         Me.lbl_Comment_value_Range_Aout_0.Location = New System.Drawing.Point(474, 6)
         Me.lbl_Comment_value_Range_Aout_0.Name = "lbl_Comment_value_Range_Aout_0"
         Me.lbl_Comment_value_Range_Aout_0.Size = New System.Drawing.Size(150, 20)
@@ -1982,7 +1947,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Parameter_Wert
         '
-        Me.lbl_Parameter_Wert.AutoSize = True
         Me.lbl_Parameter_Wert.Location = New System.Drawing.Point(6, 32)
         Me.lbl_Parameter_Wert.Name = "lbl_Parameter_Wert"
         Me.lbl_Parameter_Wert.Size = New System.Drawing.Size(150, 20)
@@ -1997,7 +1961,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Bremsenlueftzeit
         '
-        Me.lbl_PME_Bremsenlueftzeit.AutoSize = True
         Me.lbl_PME_Bremsenlueftzeit.Location = New System.Drawing.Point(238, 32)
         Me.lbl_PME_Bremsenlueftzeit.Name = "lbl_PME_Bremsenlueftzeit"
         Me.lbl_PME_Bremsenlueftzeit.Size = New System.Drawing.Size(150, 20)
@@ -2021,7 +1984,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Bremseneinfallzeit
         '
-        Me.lbl_PME_Bremseneinfallzeit.AutoSize = True
         Me.lbl_PME_Bremseneinfallzeit.Location = New System.Drawing.Point(556, 32)
         Me.lbl_PME_Bremseneinfallzeit.Name = "lbl_PME_Bremseneinfallzeit"
         Me.lbl_PME_Bremseneinfallzeit.Size = New System.Drawing.Size(150, 20)
@@ -2045,7 +2007,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_PositionWindow
         '
-        Me.lbl_PME_PositionWindow.AutoSize = True
         Me.lbl_PME_PositionWindow.Location = New System.Drawing.Point(6, 58)
         Me.lbl_PME_PositionWindow.Name = "lbl_PME_PositionWindow"
         Me.lbl_PME_PositionWindow.Size = New System.Drawing.Size(150, 20)
@@ -2069,7 +2030,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Pfaktor
         '
-        Me.lbl_PME_Pfaktor.AutoSize = True
         Me.lbl_PME_Pfaktor.Location = New System.Drawing.Point(324, 58)
         Me.lbl_PME_Pfaktor.Name = "lbl_PME_Pfaktor"
         Me.lbl_PME_Pfaktor.Size = New System.Drawing.Size(150, 20)
@@ -2093,7 +2053,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Rotation_Aout
         '
-        Me.lbl_PME_Rotation_Aout.AutoSize = True
         Me.lbl_PME_Rotation_Aout.Location = New System.Drawing.Point(6, 84)
         Me.lbl_PME_Rotation_Aout.Name = "lbl_PME_Rotation_Aout"
         Me.lbl_PME_Rotation_Aout.Size = New System.Drawing.Size(150, 20)
@@ -2117,7 +2076,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Range_Aout
         '
-        Me.lbl_PME_Range_Aout.AutoSize = True
         Me.lbl_PME_Range_Aout.Location = New System.Drawing.Point(324, 84)
         Me.lbl_PME_Range_Aout.Name = "lbl_PME_Range_Aout"
         Me.lbl_PME_Range_Aout.Size = New System.Drawing.Size(150, 20)
@@ -2157,7 +2115,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Parameter_Adresse
         '
-        Me.lbl_Parameter_Adresse.AutoSize = True
         Me.lbl_Parameter_Adresse.Location = New System.Drawing.Point(6, 110)
         Me.lbl_Parameter_Adresse.Name = "lbl_Parameter_Adresse"
         Me.lbl_Parameter_Adresse.Size = New System.Drawing.Size(150, 20)
@@ -2165,7 +2122,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CustomerAdvancedSettings
         '
-        Me.lbl_CustomerAdvancedSettings.AutoSize = True
         Me.lbl_CustomerAdvancedSettings.Location = New System.Drawing.Point(162, 110)
         Me.lbl_CustomerAdvancedSettings.Name = "lbl_CustomerAdvancedSettings"
         Me.lbl_CustomerAdvancedSettings.Size = New System.Drawing.Size(150, 20)
@@ -2173,7 +2129,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Error
         '
-        Me.lb_Error.AutoSize = True
         Me.lb_Error.Location = New System.Drawing.Point(318, 110)
         Me.lb_Error.Name = "lb_Error"
         Me.lb_Error.Size = New System.Drawing.Size(150, 20)
@@ -2181,7 +2136,6 @@ Partial Class frm_WelletraTool
         '
         'lb_In_Positon
         '
-        Me.lb_In_Positon.AutoSize = True
         Me.lb_In_Positon.Location = New System.Drawing.Point(474, 110)
         Me.lb_In_Positon.Name = "lb_In_Positon"
         Me.lb_In_Positon.Size = New System.Drawing.Size(150, 20)
@@ -2205,7 +2159,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Hysterese_digital_output
         '
-        Me.lb_Hysterese_digital_output.AutoSize = True
         Me.lb_Hysterese_digital_output.Location = New System.Drawing.Point(6, 136)
         Me.lb_Hysterese_digital_output.Name = "lb_Hysterese_digital_output"
         Me.lb_Hysterese_digital_output.Size = New System.Drawing.Size(150, 20)
@@ -2213,7 +2166,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Comment_value_rotation_Force_1
         '
-        Me.lbl_Comment_value_rotation_Force_1.AutoSize = True
         Me.lbl_Comment_value_rotation_Force_1.Location = New System.Drawing.Point(162, 136)
         Me.lbl_Comment_value_rotation_Force_1.Name = "lbl_Comment_value_rotation_Force_1"
         Me.lbl_Comment_value_rotation_Force_1.Size = New System.Drawing.Size(150, 20)
@@ -2221,7 +2173,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Comment_value_rotation_Force_0
         '
-        Me.lbl_Comment_value_rotation_Force_0.AutoSize = True
         Me.lbl_Comment_value_rotation_Force_0.Location = New System.Drawing.Point(318, 136)
         Me.lbl_Comment_value_rotation_Force_0.Name = "lbl_Comment_value_rotation_Force_0"
         Me.lbl_Comment_value_rotation_Force_0.Size = New System.Drawing.Size(150, 20)
@@ -2229,7 +2180,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Rotation_Aout_force
         '
-        Me.lbl_PME_Rotation_Aout_force.AutoSize = True
         Me.lbl_PME_Rotation_Aout_force.Location = New System.Drawing.Point(474, 136)
         Me.lbl_PME_Rotation_Aout_force.Name = "lbl_PME_Rotation_Aout_force"
         Me.lbl_PME_Rotation_Aout_force.Size = New System.Drawing.Size(150, 20)
@@ -2237,7 +2187,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_m_Stator_Widerstand
         '
-        Me.lbl_PME_m_Stator_Widerstand.AutoSize = True
         Me.lbl_PME_m_Stator_Widerstand.Location = New System.Drawing.Point(6, 162)
         Me.lbl_PME_m_Stator_Widerstand.Name = "lbl_PME_m_Stator_Widerstand"
         Me.lbl_PME_m_Stator_Widerstand.Size = New System.Drawing.Size(150, 20)
@@ -2252,7 +2201,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PME_Motor_Parameteridentifikation
         '
-        Me.lbl_PME_Motor_Parameteridentifikation.AutoSize = True
         Me.lbl_PME_Motor_Parameteridentifikation.Location = New System.Drawing.Point(238, 162)
         Me.lbl_PME_Motor_Parameteridentifikation.Name = "lbl_PME_Motor_Parameteridentifikation"
         Me.lbl_PME_Motor_Parameteridentifikation.Size = New System.Drawing.Size(150, 20)
@@ -2273,7 +2221,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Function_At_Current_Limit_CAS
         '
-        Me.lb_Function_At_Current_Limit_CAS.AutoSize = True
         Me.lb_Function_At_Current_Limit_CAS.Location = New System.Drawing.Point(576, 162)
         Me.lb_Function_At_Current_Limit_CAS.Name = "lb_Function_At_Current_Limit_CAS"
         Me.lb_Function_At_Current_Limit_CAS.Size = New System.Drawing.Size(150, 20)
@@ -2288,7 +2235,6 @@ Partial Class frm_WelletraTool
         '
         'LB_Function_Digital_Output
         '
-        Me.LB_Function_Digital_Output.AutoSize = True
         Me.LB_Function_Digital_Output.Location = New System.Drawing.Point(6, 188)
         Me.LB_Function_Digital_Output.Name = "LB_Function_Digital_Output"
         Me.LB_Function_Digital_Output.Size = New System.Drawing.Size(150, 20)
@@ -2317,7 +2263,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Torque_Limit
         '
-        Me.lb_Torque_Limit.AutoSize = True
         Me.lb_Torque_Limit.Location = New System.Drawing.Point(6, 214)
         Me.lb_Torque_Limit.Name = "lb_Torque_Limit"
         Me.lb_Torque_Limit.Size = New System.Drawing.Size(150, 20)
@@ -2333,7 +2278,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Encoder_Set
         '
-        Me.lbl_Encoder_Set.AutoSize = True
         Me.lbl_Encoder_Set.Location = New System.Drawing.Point(248, 214)
         Me.lbl_Encoder_Set.Name = "lbl_Encoder_Set"
         Me.lbl_Encoder_Set.Size = New System.Drawing.Size(150, 20)
@@ -2341,7 +2285,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Encoder_Set_2
         '
-        Me.lbl_Encoder_Set_2.AutoSize = True
         Me.lbl_Encoder_Set_2.Location = New System.Drawing.Point(404, 214)
         Me.lbl_Encoder_Set_2.Name = "lbl_Encoder_Set_2"
         Me.lbl_Encoder_Set_2.Size = New System.Drawing.Size(150, 20)
@@ -2349,7 +2292,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_new_encoder_value
         '
-        Me.lbl_new_encoder_value.AutoSize = True
         Me.lbl_new_encoder_value.Location = New System.Drawing.Point(560, 214)
         Me.lbl_new_encoder_value.Name = "lbl_new_encoder_value"
         Me.lbl_new_encoder_value.Size = New System.Drawing.Size(150, 20)
@@ -2502,7 +2444,6 @@ Partial Class frm_WelletraTool
         '
         'Label77
         '
-        Me.Label77.AutoSize = True
         Me.Label77.Location = New System.Drawing.Point(582, 32)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(150, 20)
@@ -2524,7 +2465,6 @@ Partial Class frm_WelletraTool
         '
         'Label78
         '
-        Me.Label78.AutoSize = True
         Me.Label78.Location = New System.Drawing.Point(6, 58)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(150, 20)
@@ -2597,7 +2537,6 @@ Partial Class frm_WelletraTool
         '
         'Label85
         '
-        Me.Label85.AutoSize = True
         Me.Label85.Location = New System.Drawing.Point(82, 84)
         Me.Label85.Name = "Label85"
         Me.Label85.Size = New System.Drawing.Size(150, 20)
@@ -2606,7 +2545,6 @@ Partial Class frm_WelletraTool
         '
         'Label84
         '
-        Me.Label84.AutoSize = True
         Me.Label84.Location = New System.Drawing.Point(238, 84)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(150, 20)
@@ -2615,7 +2553,6 @@ Partial Class frm_WelletraTool
         '
         'Label83
         '
-        Me.Label83.AutoSize = True
         Me.Label83.Location = New System.Drawing.Point(394, 84)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(150, 20)
@@ -2624,7 +2561,6 @@ Partial Class frm_WelletraTool
         '
         'Label82
         '
-        Me.Label82.AutoSize = True
         Me.Label82.Location = New System.Drawing.Point(550, 84)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(150, 20)
@@ -2667,7 +2603,6 @@ Partial Class frm_WelletraTool
         '
         'Label87
         '
-        Me.Label87.AutoSize = True
         Me.Label87.Location = New System.Drawing.Point(92, 110)
         Me.Label87.Name = "Label87"
         Me.Label87.Size = New System.Drawing.Size(150, 20)
@@ -2702,7 +2637,6 @@ Partial Class frm_WelletraTool
         '
         'Label88
         '
-        Me.Label88.AutoSize = True
         Me.Label88.Location = New System.Drawing.Point(496, 110)
         Me.Label88.Name = "Label88"
         Me.Label88.Size = New System.Drawing.Size(150, 20)
@@ -2725,7 +2659,6 @@ Partial Class frm_WelletraTool
         '
         'Label92
         '
-        Me.Label92.AutoSize = True
         Me.Label92.Location = New System.Drawing.Point(6, 136)
         Me.Label92.Name = "Label92"
         Me.Label92.Size = New System.Drawing.Size(150, 20)
@@ -2734,7 +2667,6 @@ Partial Class frm_WelletraTool
         '
         'Label91
         '
-        Me.Label91.AutoSize = True
         Me.Label91.Location = New System.Drawing.Point(162, 136)
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(150, 20)
@@ -2743,7 +2675,6 @@ Partial Class frm_WelletraTool
         '
         'Label90
         '
-        Me.Label90.AutoSize = True
         Me.Label90.Location = New System.Drawing.Point(318, 136)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(150, 20)
@@ -2752,7 +2683,6 @@ Partial Class frm_WelletraTool
         '
         'Label93
         '
-        Me.Label93.AutoSize = True
         Me.Label93.Location = New System.Drawing.Point(474, 136)
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(150, 20)
@@ -2761,7 +2691,6 @@ Partial Class frm_WelletraTool
         '
         'Label94
         '
-        Me.Label94.AutoSize = True
         Me.Label94.Location = New System.Drawing.Point(6, 162)
         Me.Label94.Name = "Label94"
         Me.Label94.Size = New System.Drawing.Size(150, 20)
@@ -2794,7 +2723,6 @@ Partial Class frm_WelletraTool
         '
         'Label95
         '
-        Me.Label95.AutoSize = True
         Me.Label95.Location = New System.Drawing.Point(390, 162)
         Me.Label95.Name = "Label95"
         Me.Label95.Size = New System.Drawing.Size(150, 20)
@@ -2803,7 +2731,6 @@ Partial Class frm_WelletraTool
         '
         'Label96
         '
-        Me.Label96.AutoSize = True
         Me.Label96.Location = New System.Drawing.Point(546, 162)
         Me.Label96.Name = "Label96"
         Me.Label96.Size = New System.Drawing.Size(150, 20)
@@ -2812,7 +2739,6 @@ Partial Class frm_WelletraTool
         '
         'Label97
         '
-        Me.Label97.AutoSize = True
         Me.Label97.Location = New System.Drawing.Point(6, 188)
         Me.Label97.Name = "Label97"
         Me.Label97.Size = New System.Drawing.Size(150, 20)
@@ -2949,7 +2875,6 @@ Partial Class frm_WelletraTool
         '
         'Label110
         '
-        Me.Label110.AutoSize = True
         Me.Label110.Location = New System.Drawing.Point(386, 214)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(150, 20)
@@ -2958,7 +2883,6 @@ Partial Class frm_WelletraTool
         '
         'Label111
         '
-        Me.Label111.AutoSize = True
         Me.Label111.Location = New System.Drawing.Point(542, 214)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(150, 20)
@@ -2967,7 +2891,6 @@ Partial Class frm_WelletraTool
         '
         'Label112
         '
-        Me.Label112.AutoSize = True
         Me.Label112.Location = New System.Drawing.Point(6, 240)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(150, 20)
@@ -2976,7 +2899,6 @@ Partial Class frm_WelletraTool
         '
         'Label113
         '
-        Me.Label113.AutoSize = True
         Me.Label113.Location = New System.Drawing.Point(162, 240)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(150, 20)
@@ -2985,7 +2907,6 @@ Partial Class frm_WelletraTool
         '
         'Label106
         '
-        Me.Label106.AutoSize = True
         Me.Label106.Location = New System.Drawing.Point(318, 240)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(150, 20)
@@ -2994,7 +2915,6 @@ Partial Class frm_WelletraTool
         '
         'Label107
         '
-        Me.Label107.AutoSize = True
         Me.Label107.Location = New System.Drawing.Point(474, 240)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(150, 20)
@@ -3003,7 +2923,6 @@ Partial Class frm_WelletraTool
         '
         'Label108
         '
-        Me.Label108.AutoSize = True
         Me.Label108.Location = New System.Drawing.Point(6, 266)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(150, 20)
@@ -3012,7 +2931,6 @@ Partial Class frm_WelletraTool
         '
         'Label109
         '
-        Me.Label109.AutoSize = True
         Me.Label109.Location = New System.Drawing.Point(162, 266)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(150, 20)
@@ -3021,7 +2939,6 @@ Partial Class frm_WelletraTool
         '
         'Label102
         '
-        Me.Label102.AutoSize = True
         Me.Label102.Location = New System.Drawing.Point(318, 266)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(150, 20)
@@ -3030,7 +2947,6 @@ Partial Class frm_WelletraTool
         '
         'Label103
         '
-        Me.Label103.AutoSize = True
         Me.Label103.Location = New System.Drawing.Point(474, 266)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(150, 20)
@@ -3039,7 +2955,6 @@ Partial Class frm_WelletraTool
         '
         'Label104
         '
-        Me.Label104.AutoSize = True
         Me.Label104.Location = New System.Drawing.Point(6, 292)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(150, 20)
@@ -3048,7 +2963,6 @@ Partial Class frm_WelletraTool
         '
         'Label105
         '
-        Me.Label105.AutoSize = True
         Me.Label105.Location = New System.Drawing.Point(162, 292)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(150, 20)
@@ -3057,7 +2971,6 @@ Partial Class frm_WelletraTool
         '
         'Label101
         '
-        Me.Label101.AutoSize = True
         Me.Label101.Location = New System.Drawing.Point(318, 292)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(150, 20)
@@ -3066,7 +2979,6 @@ Partial Class frm_WelletraTool
         '
         'Label100
         '
-        Me.Label100.AutoSize = True
         Me.Label100.Location = New System.Drawing.Point(474, 292)
         Me.Label100.Name = "Label100"
         Me.Label100.Size = New System.Drawing.Size(150, 20)
@@ -3075,7 +2987,6 @@ Partial Class frm_WelletraTool
         '
         'Label99
         '
-        Me.Label99.AutoSize = True
         Me.Label99.Location = New System.Drawing.Point(6, 318)
         Me.Label99.Name = "Label99"
         Me.Label99.Size = New System.Drawing.Size(150, 20)
@@ -3084,7 +2995,6 @@ Partial Class frm_WelletraTool
         '
         'Label98
         '
-        Me.Label98.AutoSize = True
         Me.Label98.Location = New System.Drawing.Point(162, 318)
         Me.Label98.Name = "Label98"
         Me.Label98.Size = New System.Drawing.Size(150, 20)
@@ -3221,7 +3131,6 @@ Partial Class frm_WelletraTool
         '
         'Label114
         '
-        Me.Label114.AutoSize = True
         Me.Label114.Location = New System.Drawing.Point(538, 344)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(150, 20)
@@ -3230,7 +3139,6 @@ Partial Class frm_WelletraTool
         '
         'Label115
         '
-        Me.Label115.AutoSize = True
         Me.Label115.Location = New System.Drawing.Point(6, 370)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(150, 20)
@@ -3239,7 +3147,6 @@ Partial Class frm_WelletraTool
         '
         'Label116
         '
-        Me.Label116.AutoSize = True
         Me.Label116.Location = New System.Drawing.Point(162, 370)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(150, 20)
@@ -3248,7 +3155,6 @@ Partial Class frm_WelletraTool
         '
         'Label117
         '
-        Me.Label117.AutoSize = True
         Me.Label117.Location = New System.Drawing.Point(318, 370)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(150, 20)
@@ -3257,7 +3163,6 @@ Partial Class frm_WelletraTool
         '
         'Label118
         '
-        Me.Label118.AutoSize = True
         Me.Label118.Location = New System.Drawing.Point(474, 370)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(150, 20)
@@ -3266,7 +3171,6 @@ Partial Class frm_WelletraTool
         '
         'Label119
         '
-        Me.Label119.AutoSize = True
         Me.Label119.Location = New System.Drawing.Point(6, 396)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(150, 20)
@@ -3275,7 +3179,6 @@ Partial Class frm_WelletraTool
         '
         'Label120
         '
-        Me.Label120.AutoSize = True
         Me.Label120.Location = New System.Drawing.Point(162, 396)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(150, 20)
@@ -3284,7 +3187,6 @@ Partial Class frm_WelletraTool
         '
         'Label121
         '
-        Me.Label121.AutoSize = True
         Me.Label121.Location = New System.Drawing.Point(318, 396)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(150, 20)
@@ -3293,7 +3195,6 @@ Partial Class frm_WelletraTool
         '
         'Label122
         '
-        Me.Label122.AutoSize = True
         Me.Label122.Location = New System.Drawing.Point(474, 396)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(150, 20)
@@ -3302,7 +3203,6 @@ Partial Class frm_WelletraTool
         '
         'Label123
         '
-        Me.Label123.AutoSize = True
         Me.Label123.Location = New System.Drawing.Point(6, 422)
         Me.Label123.Name = "Label123"
         Me.Label123.Size = New System.Drawing.Size(150, 20)
@@ -3311,7 +3211,6 @@ Partial Class frm_WelletraTool
         '
         'Label124
         '
-        Me.Label124.AutoSize = True
         Me.Label124.Location = New System.Drawing.Point(162, 422)
         Me.Label124.Name = "Label124"
         Me.Label124.Size = New System.Drawing.Size(150, 20)
@@ -3320,7 +3219,6 @@ Partial Class frm_WelletraTool
         '
         'Label125
         '
-        Me.Label125.AutoSize = True
         Me.Label125.Location = New System.Drawing.Point(318, 422)
         Me.Label125.Name = "Label125"
         Me.Label125.Size = New System.Drawing.Size(150, 20)
@@ -3329,7 +3227,6 @@ Partial Class frm_WelletraTool
         '
         'Label126
         '
-        Me.Label126.AutoSize = True
         Me.Label126.Location = New System.Drawing.Point(474, 422)
         Me.Label126.Name = "Label126"
         Me.Label126.Size = New System.Drawing.Size(150, 20)
@@ -3338,7 +3235,6 @@ Partial Class frm_WelletraTool
         '
         'Label127
         '
-        Me.Label127.AutoSize = True
         Me.Label127.Location = New System.Drawing.Point(6, 448)
         Me.Label127.Name = "Label127"
         Me.Label127.Size = New System.Drawing.Size(150, 20)
@@ -3347,7 +3243,6 @@ Partial Class frm_WelletraTool
         '
         'Label128
         '
-        Me.Label128.AutoSize = True
         Me.Label128.Location = New System.Drawing.Point(162, 448)
         Me.Label128.Name = "Label128"
         Me.Label128.Size = New System.Drawing.Size(150, 20)
@@ -3356,7 +3251,6 @@ Partial Class frm_WelletraTool
         '
         'Label129
         '
-        Me.Label129.AutoSize = True
         Me.Label129.Location = New System.Drawing.Point(318, 448)
         Me.Label129.Name = "Label129"
         Me.Label129.Size = New System.Drawing.Size(150, 20)
@@ -3395,7 +3289,6 @@ Partial Class frm_WelletraTool
         '
         'Lb_IP_Adress_Set
         '
-        Me.Lb_IP_Adress_Set.AutoSize = True
         Me.Lb_IP_Adress_Set.Location = New System.Drawing.Point(6, 474)
         Me.Lb_IP_Adress_Set.Name = "Lb_IP_Adress_Set"
         Me.Lb_IP_Adress_Set.Size = New System.Drawing.Size(150, 20)
@@ -3436,7 +3329,6 @@ Partial Class frm_WelletraTool
         '
         'Lb_IP_Adress_ACT
         '
-        Me.Lb_IP_Adress_ACT.AutoSize = True
         Me.Lb_IP_Adress_ACT.Location = New System.Drawing.Point(466, 474)
         Me.Lb_IP_Adress_ACT.Name = "Lb_IP_Adress_ACT"
         Me.Lb_IP_Adress_ACT.Size = New System.Drawing.Size(150, 20)
@@ -3752,7 +3644,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_Letzte_5
         '
-        Me.lbl_Stoerung_Letzte_5.AutoSize = True
         Me.lbl_Stoerung_Letzte_5.Location = New System.Drawing.Point(6, 58)
         Me.lbl_Stoerung_Letzte_5.Name = "lbl_Stoerung_Letzte_5"
         Me.lbl_Stoerung_Letzte_5.Size = New System.Drawing.Size(150, 20)
@@ -3767,7 +3658,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_Letzte_4
         '
-        Me.lbl_Stoerung_Letzte_4.AutoSize = True
         Me.lbl_Stoerung_Letzte_4.Location = New System.Drawing.Point(238, 58)
         Me.lbl_Stoerung_Letzte_4.Name = "lbl_Stoerung_Letzte_4"
         Me.lbl_Stoerung_Letzte_4.Size = New System.Drawing.Size(150, 20)
@@ -3782,7 +3672,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_Letzte_3
         '
-        Me.lbl_Stoerung_Letzte_3.AutoSize = True
         Me.lbl_Stoerung_Letzte_3.Location = New System.Drawing.Point(470, 58)
         Me.lbl_Stoerung_Letzte_3.Name = "lbl_Stoerung_Letzte_3"
         Me.lbl_Stoerung_Letzte_3.Size = New System.Drawing.Size(150, 20)
@@ -3797,7 +3686,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_Letzte_2
         '
-        Me.lbl_Stoerung_Letzte_2.AutoSize = True
         Me.lbl_Stoerung_Letzte_2.Location = New System.Drawing.Point(6, 84)
         Me.lbl_Stoerung_Letzte_2.Name = "lbl_Stoerung_Letzte_2"
         Me.lbl_Stoerung_Letzte_2.Size = New System.Drawing.Size(150, 20)
@@ -3812,7 +3700,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_Letzte_1
         '
-        Me.lbl_Stoerung_Letzte_1.AutoSize = True
         Me.lbl_Stoerung_Letzte_1.Location = New System.Drawing.Point(238, 84)
         Me.lbl_Stoerung_Letzte_1.Name = "lbl_Stoerung_Letzte_1"
         Me.lbl_Stoerung_Letzte_1.Size = New System.Drawing.Size(150, 20)
@@ -3827,7 +3714,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_Grund_Einschaltsperre
         '
-        Me.lbl_Stoerung_Grund_Einschaltsperre.AutoSize = True
         Me.lbl_Stoerung_Grund_Einschaltsperre.Location = New System.Drawing.Point(470, 84)
         Me.lbl_Stoerung_Grund_Einschaltsperre.Name = "lbl_Stoerung_Grund_Einschaltsperre"
         Me.lbl_Stoerung_Grund_Einschaltsperre.Size = New System.Drawing.Size(150, 20)
@@ -3842,7 +3728,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Warnung_aktuell
         '
-        Me.lbl_Warnung_aktuell.AutoSize = True
         Me.lbl_Warnung_aktuell.Location = New System.Drawing.Point(6, 110)
         Me.lbl_Warnung_aktuell.Name = "lbl_Warnung_aktuell"
         Me.lbl_Warnung_aktuell.Size = New System.Drawing.Size(150, 20)
@@ -3857,7 +3742,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Stoerung_aktuell
         '
-        Me.lbl_Stoerung_aktuell.AutoSize = True
         Me.lbl_Stoerung_aktuell.Location = New System.Drawing.Point(238, 110)
         Me.lbl_Stoerung_aktuell.Name = "lbl_Stoerung_aktuell"
         Me.lbl_Stoerung_aktuell.Size = New System.Drawing.Size(150, 20)
@@ -3872,7 +3756,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Errors
         '
-        Me.lbl_Errors.AutoSize = True
         Me.lbl_Errors.Location = New System.Drawing.Point(470, 110)
         Me.lbl_Errors.Name = "lbl_Errors"
         Me.lbl_Errors.Size = New System.Drawing.Size(150, 20)
@@ -3880,7 +3763,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Error
         '
-        Me.lbl_PW_Error.AutoSize = True
         Me.lbl_PW_Error.Location = New System.Drawing.Point(626, 110)
         Me.lbl_PW_Error.Name = "lbl_PW_Error"
         Me.lbl_PW_Error.Size = New System.Drawing.Size(150, 20)
@@ -4224,7 +4106,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Help
         '
-        Me.lbl_Help.AutoSize = True
         Me.lbl_Help.Location = New System.Drawing.Point(6, 110)
         Me.lbl_Help.Name = "lbl_Help"
         Me.lbl_Help.Size = New System.Drawing.Size(150, 20)
@@ -4232,7 +4113,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Version_Name
         '
-        Me.lb_Version_Name.AutoSize = True
         Me.lb_Version_Name.Location = New System.Drawing.Point(162, 110)
         Me.lb_Version_Name.Name = "lb_Version_Name"
         Me.lb_Version_Name.Size = New System.Drawing.Size(150, 20)
@@ -4240,7 +4120,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CurrentState
         '
-        Me.lbl_CurrentState.AutoSize = True
         Me.lbl_CurrentState.Location = New System.Drawing.Point(318, 110)
         Me.lbl_CurrentState.Name = "lbl_CurrentState"
         Me.lbl_CurrentState.Size = New System.Drawing.Size(150, 20)
@@ -4528,7 +4407,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CS_ParA_max_Pos
         '
-        Me.lbl_CS_ParA_max_Pos.AutoSize = True
         Me.lbl_CS_ParA_max_Pos.Location = New System.Drawing.Point(6, 6)
         Me.lbl_CS_ParA_max_Pos.Name = "lbl_CS_ParA_max_Pos"
         Me.lbl_CS_ParA_max_Pos.Size = New System.Drawing.Size(150, 20)
@@ -4536,7 +4414,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CS_ParA_min_Pos
         '
-        Me.lbl_CS_ParA_min_Pos.AutoSize = True
         Me.lbl_CS_ParA_min_Pos.Location = New System.Drawing.Point(162, 6)
         Me.lbl_CS_ParA_min_Pos.Name = "lbl_CS_ParA_min_Pos"
         Me.lbl_CS_ParA_min_Pos.Size = New System.Drawing.Size(150, 20)
@@ -4544,7 +4421,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_special_password
         '
-        Me.lbl_special_password.AutoSize = True
         Me.lbl_special_password.Location = New System.Drawing.Point(318, 6)
         Me.lbl_special_password.Name = "lbl_special_password"
         Me.lbl_special_password.Size = New System.Drawing.Size(150, 20)
@@ -4641,7 +4517,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_min_Pos_offset
         '
-        Me.lbl_ParA_min_Pos_offset.AutoSize = True
         Me.lbl_ParA_min_Pos_offset.Location = New System.Drawing.Point(492, 32)
         Me.lbl_ParA_min_Pos_offset.Name = "lbl_ParA_min_Pos_offset"
         Me.lbl_ParA_min_Pos_offset.Size = New System.Drawing.Size(150, 20)
@@ -4656,7 +4531,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_Rotation_A_B
         '
-        Me.lbl_ParA_Rotation_A_B.AutoSize = True
         Me.lbl_ParA_Rotation_A_B.Location = New System.Drawing.Point(6, 58)
         Me.lbl_ParA_Rotation_A_B.Name = "lbl_ParA_Rotation_A_B"
         Me.lbl_ParA_Rotation_A_B.Size = New System.Drawing.Size(150, 20)
@@ -4677,7 +4551,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_G_Untersetzung
         '
-        Me.lbl_ParA_G_Untersetzung.AutoSize = True
         Me.lbl_ParA_G_Untersetzung.Location = New System.Drawing.Point(344, 58)
         Me.lbl_ParA_G_Untersetzung.Name = "lbl_ParA_G_Untersetzung"
         Me.lbl_ParA_G_Untersetzung.Size = New System.Drawing.Size(150, 20)
@@ -4700,7 +4573,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_G_Uebersetzung
         '
-        Me.lbl_ParA_G_Uebersetzung.AutoSize = True
         Me.lbl_ParA_G_Uebersetzung.Location = New System.Drawing.Point(6, 84)
         Me.lbl_ParA_G_Uebersetzung.Name = "lbl_ParA_G_Uebersetzung"
         Me.lbl_ParA_G_Uebersetzung.Size = New System.Drawing.Size(150, 20)
@@ -4723,7 +4595,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_SpeicherMode
         '
-        Me.lbl_ParA_SpeicherMode.AutoSize = True
         Me.lbl_ParA_SpeicherMode.Location = New System.Drawing.Point(324, 84)
         Me.lbl_ParA_SpeicherMode.Name = "lbl_ParA_SpeicherMode"
         Me.lbl_ParA_SpeicherMode.Size = New System.Drawing.Size(150, 20)
@@ -4746,7 +4617,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_Motor_Parameteridentifikation
         '
-        Me.lbl_ParA_Motor_Parameteridentifikation.AutoSize = True
         Me.lbl_ParA_Motor_Parameteridentifikation.Location = New System.Drawing.Point(6, 110)
         Me.lbl_ParA_Motor_Parameteridentifikation.Name = "lbl_ParA_Motor_Parameteridentifikation"
         Me.lbl_ParA_Motor_Parameteridentifikation.Size = New System.Drawing.Size(150, 20)
@@ -4767,7 +4637,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Stator_Widerstand
         '
-        Me.lbl_ParA_M_Stator_Widerstand.AutoSize = True
         Me.lbl_ParA_M_Stator_Widerstand.Location = New System.Drawing.Point(344, 110)
         Me.lbl_ParA_M_Stator_Widerstand.Name = "lbl_ParA_M_Stator_Widerstand"
         Me.lbl_ParA_M_Stator_Widerstand.Size = New System.Drawing.Size(150, 20)
@@ -4791,7 +4660,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Motorschaltung
         '
-        Me.lbl_ParA_M_Motorschaltung.AutoSize = True
         Me.lbl_ParA_M_Motorschaltung.Location = New System.Drawing.Point(6, 136)
         Me.lbl_ParA_M_Motorschaltung.Name = "lbl_ParA_M_Motorschaltung"
         Me.lbl_ParA_M_Motorschaltung.Size = New System.Drawing.Size(150, 20)
@@ -4812,7 +4680,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_cos_phi
         '
-        Me.lbl_ParA_M_cos_phi.AutoSize = True
         Me.lbl_ParA_M_cos_phi.Location = New System.Drawing.Point(344, 136)
         Me.lbl_ParA_M_cos_phi.Name = "lbl_ParA_M_cos_phi"
         Me.lbl_ParA_M_cos_phi.Size = New System.Drawing.Size(150, 20)
@@ -4836,7 +4703,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Nennleistung
         '
-        Me.lbl_ParA_M_Nennleistung.AutoSize = True
         Me.lbl_ParA_M_Nennleistung.Location = New System.Drawing.Point(6, 162)
         Me.lbl_ParA_M_Nennleistung.Name = "lbl_ParA_M_Nennleistung"
         Me.lbl_ParA_M_Nennleistung.Size = New System.Drawing.Size(150, 20)
@@ -4860,7 +4726,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Nennspannung
         '
-        Me.lbl_ParA_M_Nennspannung.AutoSize = True
         Me.lbl_ParA_M_Nennspannung.Location = New System.Drawing.Point(324, 162)
         Me.lbl_ParA_M_Nennspannung.Name = "lbl_ParA_M_Nennspannung"
         Me.lbl_ParA_M_Nennspannung.Size = New System.Drawing.Size(150, 20)
@@ -4883,7 +4748,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Nennstrom
         '
-        Me.lbl_ParA_M_Nennstrom.AutoSize = True
         Me.lbl_ParA_M_Nennstrom.Location = New System.Drawing.Point(6, 188)
         Me.lbl_ParA_M_Nennstrom.Name = "lbl_ParA_M_Nennstrom"
         Me.lbl_ParA_M_Nennstrom.Size = New System.Drawing.Size(150, 20)
@@ -4907,7 +4771,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Nenndrehzahl
         '
-        Me.lbl_ParA_M_Nenndrehzahl.AutoSize = True
         Me.lbl_ParA_M_Nenndrehzahl.Location = New System.Drawing.Point(324, 188)
         Me.lbl_ParA_M_Nenndrehzahl.Name = "lbl_ParA_M_Nenndrehzahl"
         Me.lbl_ParA_M_Nenndrehzahl.Size = New System.Drawing.Size(150, 20)
@@ -4930,7 +4793,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_M_Nennfrequenz
         '
-        Me.lbl_ParA_M_Nennfrequenz.AutoSize = True
         Me.lbl_ParA_M_Nennfrequenz.Location = New System.Drawing.Point(6, 214)
         Me.lbl_ParA_M_Nennfrequenz.Name = "lbl_ParA_M_Nennfrequenz"
         Me.lbl_ParA_M_Nennfrequenz.Size = New System.Drawing.Size(150, 20)
@@ -4954,7 +4816,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_Drehmoment
         '
-        Me.lbl_ParA_Drehmoment.AutoSize = True
         Me.lbl_ParA_Drehmoment.Location = New System.Drawing.Point(324, 214)
         Me.lbl_ParA_Drehmoment.Name = "lbl_ParA_Drehmoment"
         Me.lbl_ParA_Drehmoment.Size = New System.Drawing.Size(150, 20)
@@ -4977,7 +4838,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_max_Frequenz
         '
-        Me.lbl_ParA_max_Frequenz.AutoSize = True
         Me.lbl_ParA_max_Frequenz.Location = New System.Drawing.Point(6, 240)
         Me.lbl_ParA_max_Frequenz.Name = "lbl_ParA_max_Frequenz"
         Me.lbl_ParA_max_Frequenz.Size = New System.Drawing.Size(150, 20)
@@ -5001,7 +4861,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_min_Frequenz
         '
-        Me.lbl_ParA_min_Frequenz.AutoSize = True
         Me.lbl_ParA_min_Frequenz.Location = New System.Drawing.Point(324, 240)
         Me.lbl_ParA_min_Frequenz.Name = "lbl_ParA_min_Frequenz"
         Me.lbl_ParA_min_Frequenz.Size = New System.Drawing.Size(150, 20)
@@ -5057,7 +4916,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_Bremsen_Widerstand_Chopper
         '
-        Me.lbl_ParA_Bremsen_Widerstand_Chopper.AutoSize = True
         Me.lbl_ParA_Bremsen_Widerstand_Chopper.Location = New System.Drawing.Point(6, 266)
         Me.lbl_ParA_Bremsen_Widerstand_Chopper.Name = "lbl_ParA_Bremsen_Widerstand_Chopper"
         Me.lbl_ParA_Bremsen_Widerstand_Chopper.Size = New System.Drawing.Size(150, 20)
@@ -5065,7 +4923,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_Bremsen_Widerstand_Leistung
         '
-        Me.lbl_ParA_Bremsen_Widerstand_Leistung.AutoSize = True
         Me.lbl_ParA_Bremsen_Widerstand_Leistung.Location = New System.Drawing.Point(162, 266)
         Me.lbl_ParA_Bremsen_Widerstand_Leistung.Name = "lbl_ParA_Bremsen_Widerstand_Leistung"
         Me.lbl_ParA_Bremsen_Widerstand_Leistung.Size = New System.Drawing.Size(150, 20)
@@ -5073,7 +4930,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_Bremsen_Widerstand_Wert
         '
-        Me.lbl_ParA_Bremsen_Widerstand_Wert.AutoSize = True
         Me.lbl_ParA_Bremsen_Widerstand_Wert.Location = New System.Drawing.Point(318, 266)
         Me.lbl_ParA_Bremsen_Widerstand_Wert.Name = "lbl_ParA_Bremsen_Widerstand_Wert"
         Me.lbl_ParA_Bremsen_Widerstand_Wert.Size = New System.Drawing.Size(150, 20)
@@ -5089,7 +4945,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_max_Pos_Offeset
         '
-        Me.lbl_ParA_max_Pos_Offeset.AutoSize = True
         Me.lbl_ParA_max_Pos_Offeset.Location = New System.Drawing.Point(560, 266)
         Me.lbl_ParA_max_Pos_Offeset.Name = "lbl_ParA_max_Pos_Offeset"
         Me.lbl_ParA_max_Pos_Offeset.Size = New System.Drawing.Size(150, 20)
@@ -5105,7 +4960,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_CylinderSettings
         '
-        Me.lbl_CylinderSettings.AutoSize = True
         Me.lbl_CylinderSettings.Location = New System.Drawing.Point(6, 292)
         Me.lbl_CylinderSettings.Name = "lbl_CylinderSettings"
         Me.lbl_CylinderSettings.Size = New System.Drawing.Size(150, 20)
@@ -5113,7 +4967,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_G_Ubersetzung_Motor_Geber2
         '
-        Me.lbl_ParA_G_Ubersetzung_Motor_Geber2.AutoSize = True
         Me.lbl_ParA_G_Ubersetzung_Motor_Geber2.Location = New System.Drawing.Point(162, 292)
         Me.lbl_ParA_G_Ubersetzung_Motor_Geber2.Name = "lbl_ParA_G_Ubersetzung_Motor_Geber2"
         Me.lbl_ParA_G_Ubersetzung_Motor_Geber2.Size = New System.Drawing.Size(150, 20)
@@ -5121,7 +4974,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ParA_G_Ubersetzung_Motor_Geber1
         '
-        Me.lbl_ParA_G_Ubersetzung_Motor_Geber1.AutoSize = True
         Me.lbl_ParA_G_Ubersetzung_Motor_Geber1.Location = New System.Drawing.Point(318, 292)
         Me.lbl_ParA_G_Ubersetzung_Motor_Geber1.Name = "lbl_ParA_G_Ubersetzung_Motor_Geber1"
         Me.lbl_ParA_G_Ubersetzung_Motor_Geber1.Size = New System.Drawing.Size(150, 20)
@@ -5137,7 +4989,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_reset_passwort
         '
-        Me.lbl_reset_passwort.AutoSize = True
         Me.lbl_reset_passwort.Location = New System.Drawing.Point(560, 292)
         Me.lbl_reset_passwort.Name = "lbl_reset_passwort"
         Me.lbl_reset_passwort.Size = New System.Drawing.Size(150, 20)
@@ -5314,7 +5165,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Speed_Setpoint_Poti_Analog_Input
         '
-        Me.lb_Speed_Setpoint_Poti_Analog_Input.AutoSize = True
         Me.lb_Speed_Setpoint_Poti_Analog_Input.Location = New System.Drawing.Point(204, 122)
         Me.lb_Speed_Setpoint_Poti_Analog_Input.Name = "lb_Speed_Setpoint_Poti_Analog_Input"
         Me.lb_Speed_Setpoint_Poti_Analog_Input.Size = New System.Drawing.Size(150, 20)
@@ -5357,7 +5207,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Digital_Outputs
         '
-        Me.lbl_Digital_Outputs.AutoSize = True
         Me.lbl_Digital_Outputs.Location = New System.Drawing.Point(158, 646)
         Me.lbl_Digital_Outputs.Name = "lbl_Digital_Outputs"
         Me.lbl_Digital_Outputs.Size = New System.Drawing.Size(150, 20)
@@ -5365,7 +5214,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Digital_Inputs
         '
-        Me.lbl_Digital_Inputs.AutoSize = True
         Me.lbl_Digital_Inputs.Location = New System.Drawing.Point(314, 646)
         Me.lbl_Digital_Inputs.Name = "lbl_Digital_Inputs"
         Me.lbl_Digital_Inputs.Size = New System.Drawing.Size(150, 20)
@@ -5379,7 +5227,6 @@ Partial Class frm_WelletraTool
         '
         'Label70
         '
-        Me.Label70.AutoSize = True
         Me.Label70.Location = New System.Drawing.Point(546, 646)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(150, 20)
@@ -5396,7 +5243,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ComPort
         '
-        Me.lbl_ComPort.AutoSize = True
         Me.lbl_ComPort.Location = New System.Drawing.Point(898, 646)
         Me.lbl_ComPort.Name = "lbl_ComPort"
         Me.lbl_ComPort.Size = New System.Drawing.Size(150, 20)
@@ -5516,7 +5362,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN1
         '
-        Me.lbl_DIN1.AutoSize = True
         Me.lbl_DIN1.Location = New System.Drawing.Point(6, 698)
         Me.lbl_DIN1.Name = "lbl_DIN1"
         Me.lbl_DIN1.Size = New System.Drawing.Size(150, 20)
@@ -5524,7 +5369,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN2
         '
-        Me.lbl_DIN2.AutoSize = True
         Me.lbl_DIN2.Location = New System.Drawing.Point(162, 698)
         Me.lbl_DIN2.Name = "lbl_DIN2"
         Me.lbl_DIN2.Size = New System.Drawing.Size(150, 20)
@@ -5532,7 +5376,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN3
         '
-        Me.lbl_DIN3.AutoSize = True
         Me.lbl_DIN3.Location = New System.Drawing.Point(318, 698)
         Me.lbl_DIN3.Name = "lbl_DIN3"
         Me.lbl_DIN3.Size = New System.Drawing.Size(150, 20)
@@ -5540,7 +5383,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN4
         '
-        Me.lbl_DIN4.AutoSize = True
         Me.lbl_DIN4.Location = New System.Drawing.Point(474, 698)
         Me.lbl_DIN4.Name = "lbl_DIN4"
         Me.lbl_DIN4.Size = New System.Drawing.Size(150, 20)
@@ -5548,7 +5390,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN5
         '
-        Me.lbl_DIN5.AutoSize = True
         Me.lbl_DIN5.Location = New System.Drawing.Point(630, 698)
         Me.lbl_DIN5.Name = "lbl_DIN5"
         Me.lbl_DIN5.Size = New System.Drawing.Size(150, 20)
@@ -5556,7 +5397,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN6
         '
-        Me.lbl_DIN6.AutoSize = True
         Me.lbl_DIN6.Location = New System.Drawing.Point(786, 698)
         Me.lbl_DIN6.Name = "lbl_DIN6"
         Me.lbl_DIN6.Size = New System.Drawing.Size(150, 20)
@@ -5564,7 +5404,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN7
         '
-        Me.lbl_DIN7.AutoSize = True
         Me.lbl_DIN7.Location = New System.Drawing.Point(942, 698)
         Me.lbl_DIN7.Name = "lbl_DIN7"
         Me.lbl_DIN7.Size = New System.Drawing.Size(150, 20)
@@ -5572,7 +5411,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_DIN8
         '
-        Me.lbl_DIN8.AutoSize = True
         Me.lbl_DIN8.Location = New System.Drawing.Point(6, 724)
         Me.lbl_DIN8.Name = "lbl_DIN8"
         Me.lbl_DIN8.Size = New System.Drawing.Size(150, 20)
@@ -5593,7 +5431,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ComConnection
         '
-        Me.lbl_ComConnection.AutoSize = True
         Me.lbl_ComConnection.Location = New System.Drawing.Point(374, 724)
         Me.lbl_ComConnection.Name = "lbl_ComConnection"
         Me.lbl_ComConnection.Size = New System.Drawing.Size(150, 20)
@@ -5601,7 +5438,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_BaudRate
         '
-        Me.lbl_BaudRate.AutoSize = True
         Me.lbl_BaudRate.Location = New System.Drawing.Point(530, 724)
         Me.lbl_BaudRate.Name = "lbl_BaudRate"
         Me.lbl_BaudRate.Size = New System.Drawing.Size(150, 20)
@@ -5609,7 +5445,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_reason_not_to_start
         '
-        Me.lbl_reason_not_to_start.AutoSize = True
         Me.lbl_reason_not_to_start.Location = New System.Drawing.Point(686, 724)
         Me.lbl_reason_not_to_start.Name = "lbl_reason_not_to_start"
         Me.lbl_reason_not_to_start.Size = New System.Drawing.Size(150, 20)
@@ -5685,7 +5520,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Motorstrom_DM
         '
-        Me.lbl_PW_Motorstrom_DM.AutoSize = True
         Me.lbl_PW_Motorstrom_DM.Location = New System.Drawing.Point(92, 750)
         Me.lbl_PW_Motorstrom_DM.Name = "lbl_PW_Motorstrom_DM"
         Me.lbl_PW_Motorstrom_DM.Size = New System.Drawing.Size(150, 20)
@@ -5693,7 +5527,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Motorstrom
         '
-        Me.lbl_PW_Motorstrom.AutoSize = True
         Me.lbl_PW_Motorstrom.Location = New System.Drawing.Point(248, 750)
         Me.lbl_PW_Motorstrom.Name = "lbl_PW_Motorstrom"
         Me.lbl_PW_Motorstrom.Size = New System.Drawing.Size(150, 20)
@@ -5701,7 +5534,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Drehzahl
         '
-        Me.lbl_PW_Drehzahl.AutoSize = True
         Me.lbl_PW_Drehzahl.Location = New System.Drawing.Point(404, 750)
         Me.lbl_PW_Drehzahl.Name = "lbl_PW_Drehzahl"
         Me.lbl_PW_Drehzahl.Size = New System.Drawing.Size(150, 20)
@@ -5709,7 +5541,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Position
         '
-        Me.lbl_PW_Position.AutoSize = True
         Me.lbl_PW_Position.Location = New System.Drawing.Point(560, 750)
         Me.lbl_PW_Position.Name = "lbl_PW_Position"
         Me.lbl_PW_Position.Size = New System.Drawing.Size(150, 20)
@@ -5732,7 +5563,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_ActiveState
         '
-        Me.lbl_ActiveState.AutoSize = True
         Me.lbl_ActiveState.Location = New System.Drawing.Point(776, 750)
         Me.lbl_ActiveState.Name = "lbl_ActiveState"
         Me.lbl_ActiveState.Size = New System.Drawing.Size(150, 20)
@@ -5776,7 +5606,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_Data_Transfer_State
         '
-        Me.lbl_Data_Transfer_State.AutoSize = True
         Me.lbl_Data_Transfer_State.Location = New System.Drawing.Point(6, 776)
         Me.lbl_Data_Transfer_State.Name = "lbl_Data_Transfer_State"
         Me.lbl_Data_Transfer_State.Size = New System.Drawing.Size(150, 20)
@@ -5807,7 +5636,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_SP_PW_Position
         '
-        Me.lbl_SP_PW_Position.AutoSize = True
         Me.lbl_SP_PW_Position.Location = New System.Drawing.Point(298, 776)
         Me.lbl_SP_PW_Position.Name = "lbl_SP_PW_Position"
         Me.lbl_SP_PW_Position.Size = New System.Drawing.Size(150, 20)
@@ -5839,7 +5667,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Hz2
         '
-        Me.lb_Hz2.AutoSize = True
         Me.lb_Hz2.Location = New System.Drawing.Point(158, 853)
         Me.lb_Hz2.Name = "lb_Hz2"
         Me.lb_Hz2.Size = New System.Drawing.Size(150, 20)
@@ -5847,7 +5674,6 @@ Partial Class frm_WelletraTool
         '
         'lb_Hertz1
         '
-        Me.lb_Hertz1.AutoSize = True
         Me.lb_Hertz1.Location = New System.Drawing.Point(314, 853)
         Me.lb_Hertz1.Name = "lb_Hertz1"
         Me.lb_Hertz1.Size = New System.Drawing.Size(150, 20)
@@ -5855,7 +5681,6 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Geschwindikeit
         '
-        Me.lbl_PW_Geschwindikeit.AutoSize = True
         Me.lbl_PW_Geschwindikeit.Location = New System.Drawing.Point(470, 853)
         Me.lbl_PW_Geschwindikeit.Name = "lbl_PW_Geschwindikeit"
         Me.lbl_PW_Geschwindikeit.Size = New System.Drawing.Size(150, 20)

@@ -102,8 +102,14 @@ Class DriveLine
         Loop
     End Sub
 
+    ' What the stand-in printed, once its output has come to rest.
     ReadOnly Property Log As String
         Get
+            Dim seen As Integer = -1
+            Do Until seen = output.Length
+                seen = output.Length
+                Threading.Thread.Sleep(100)
+            Loop
             SyncLock output
                 Return output.ToString()
             End SyncLock
