@@ -151,13 +151,15 @@ Partial Public Class frm_WelletraTool
                 cas(i).Checked = twin(i).Checked
             End If
         Next
+        Dim boxes() As CheckBox = Option_Boxes_54()
+        Dim boxes_1() As CheckBox = Option_Boxes_21()
         option_value = 0
-        For i = 0 To Option_Boxes_54.Length - 1
-            If Option_Boxes_54(i).Checked Then option_value = option_value + (1 << i)
+        For i = 0 To boxes.Length - 1
+            If boxes(i).Checked Then option_value = option_value + (1 << i)
         Next
         option_value_1 = 0
-        For i = 0 To Option_Boxes_21.Length - 1
-            If Option_Boxes_21(i).Checked Then option_value_1 = option_value_1 + (1 << i)
+        For i = 0 To boxes_1.Length - 1
+            If boxes_1(i).Checked Then option_value_1 = option_value_1 + (1 << i)
         Next
     End Sub
 
@@ -173,8 +175,10 @@ Partial Public Class frm_WelletraTool
         For i = 1 To boxes_1.Length - 1
             boxes_1(i).Checked = (option_value_vfc_1 And (1 << i)) <> 0
         Next
-        For i = 0 To Option_Boxes_CAS.Length - 1
-            Option_Boxes_CAS(i).Checked = Option_Boxes_CAS_Twin(i).Checked
+        Dim cas() As CheckBox = Option_Boxes_CAS()
+        Dim twin() As CheckBox = Option_Boxes_CAS_Twin()
+        For i = 0 To cas.Length - 1
+            cas(i).Checked = twin(i).Checked
         Next
         cb_Option_2_different_Speeds.Checked = (option_value_vfc_1 And 1) <> 0
         cb_PROFIBUS.Checked = (option_value_vfc And 16) <> 0

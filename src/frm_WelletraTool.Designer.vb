@@ -5229,13 +5229,13 @@ Partial Class frm_WelletraTool
         '
         Me.Label70.Location = New System.Drawing.Point(546, 646)
         Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(150, 20)
+        Me.Label70.Size = New System.Drawing.Size(260, 20)
         Me.Label70.Text = "Label70"
         Me.Label70.Visible = False
         '
         'CB_Bigger_Range
         '
-        Me.CB_Bigger_Range.Location = New System.Drawing.Point(702, 646)
+        Me.CB_Bigger_Range.Location = New System.Drawing.Point(812, 646)
         Me.CB_Bigger_Range.Name = "CB_Bigger_Range"
         Me.CB_Bigger_Range.Size = New System.Drawing.Size(190, 20)
         Me.CB_Bigger_Range.Text = "Bigger Range"
@@ -5243,244 +5243,244 @@ Partial Class frm_WelletraTool
         '
         'lbl_ComPort
         '
-        Me.lbl_ComPort.Location = New System.Drawing.Point(898, 646)
+        Me.lbl_ComPort.Location = New System.Drawing.Point(6, 672)
         Me.lbl_ComPort.Name = "lbl_ComPort"
         Me.lbl_ComPort.Size = New System.Drawing.Size(150, 20)
         Me.lbl_ComPort.Text = "ComPort"
         '
         'txt_IW_Digitale_Eingaenge_DIN4
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN4.Location = New System.Drawing.Point(1054, 646)
+        Me.txt_IW_Digitale_Eingaenge_DIN4.Location = New System.Drawing.Point(162, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN4.Name = "txt_IW_Digitale_Eingaenge_DIN4"
         Me.txt_IW_Digitale_Eingaenge_DIN4.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN4.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN1
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN1.Location = New System.Drawing.Point(1130, 646)
+        Me.txt_IW_Digitale_Eingaenge_DIN1.Location = New System.Drawing.Point(238, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN1.Name = "txt_IW_Digitale_Eingaenge_DIN1"
         Me.txt_IW_Digitale_Eingaenge_DIN1.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN1.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN2
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN2.Location = New System.Drawing.Point(1206, 646)
+        Me.txt_IW_Digitale_Eingaenge_DIN2.Location = New System.Drawing.Point(314, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN2.Name = "txt_IW_Digitale_Eingaenge_DIN2"
         Me.txt_IW_Digitale_Eingaenge_DIN2.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN2.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN3
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN3.Location = New System.Drawing.Point(6, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN3.Location = New System.Drawing.Point(390, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN3.Name = "txt_IW_Digitale_Eingaenge_DIN3"
         Me.txt_IW_Digitale_Eingaenge_DIN3.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN3.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN5
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN5.Location = New System.Drawing.Point(82, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN5.Location = New System.Drawing.Point(466, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN5.Name = "txt_IW_Digitale_Eingaenge_DIN5"
         Me.txt_IW_Digitale_Eingaenge_DIN5.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN5.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN6
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN6.Location = New System.Drawing.Point(158, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN6.Location = New System.Drawing.Point(542, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN6.Name = "txt_IW_Digitale_Eingaenge_DIN6"
         Me.txt_IW_Digitale_Eingaenge_DIN6.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN6.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN7
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN7.Location = New System.Drawing.Point(234, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN7.Location = New System.Drawing.Point(618, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN7.Name = "txt_IW_Digitale_Eingaenge_DIN7"
         Me.txt_IW_Digitale_Eingaenge_DIN7.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN7.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN8
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN8.Location = New System.Drawing.Point(310, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN8.Location = New System.Drawing.Point(694, 672)
         Me.txt_IW_Digitale_Eingaenge_DIN8.Name = "txt_IW_Digitale_Eingaenge_DIN8"
         Me.txt_IW_Digitale_Eingaenge_DIN8.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN8.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT8
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT8.Location = New System.Drawing.Point(386, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT8.Location = New System.Drawing.Point(770, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT8.Name = "txt_IW_Digitale_Ausgaenge_DOUT8"
         Me.txt_IW_Digitale_Ausgaenge_DOUT8.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT8.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT7
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT7.Location = New System.Drawing.Point(462, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT7.Location = New System.Drawing.Point(846, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT7.Name = "txt_IW_Digitale_Ausgaenge_DOUT7"
         Me.txt_IW_Digitale_Ausgaenge_DOUT7.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT7.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT6
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT6.Location = New System.Drawing.Point(538, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT6.Location = New System.Drawing.Point(922, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT6.Name = "txt_IW_Digitale_Ausgaenge_DOUT6"
         Me.txt_IW_Digitale_Ausgaenge_DOUT6.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT6.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT5
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT5.Location = New System.Drawing.Point(614, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT5.Location = New System.Drawing.Point(998, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT5.Name = "txt_IW_Digitale_Ausgaenge_DOUT5"
         Me.txt_IW_Digitale_Ausgaenge_DOUT5.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT5.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT4
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT4.Location = New System.Drawing.Point(690, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT4.Location = New System.Drawing.Point(1074, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT4.Name = "txt_IW_Digitale_Ausgaenge_DOUT4"
         Me.txt_IW_Digitale_Ausgaenge_DOUT4.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT4.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT3
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT3.Location = New System.Drawing.Point(766, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT3.Location = New System.Drawing.Point(1150, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT3.Name = "txt_IW_Digitale_Ausgaenge_DOUT3"
         Me.txt_IW_Digitale_Ausgaenge_DOUT3.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT3.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT2
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT2.Location = New System.Drawing.Point(842, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT2.Location = New System.Drawing.Point(1226, 672)
         Me.txt_IW_Digitale_Ausgaenge_DOUT2.Name = "txt_IW_Digitale_Ausgaenge_DOUT2"
         Me.txt_IW_Digitale_Ausgaenge_DOUT2.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT2.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT1
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT1.Location = New System.Drawing.Point(918, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT1.Location = New System.Drawing.Point(6, 698)
         Me.txt_IW_Digitale_Ausgaenge_DOUT1.Name = "txt_IW_Digitale_Ausgaenge_DOUT1"
         Me.txt_IW_Digitale_Ausgaenge_DOUT1.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT1.Text = "0"
         '
         'lbl_DIN1
         '
-        Me.lbl_DIN1.Location = New System.Drawing.Point(6, 698)
+        Me.lbl_DIN1.Location = New System.Drawing.Point(82, 698)
         Me.lbl_DIN1.Name = "lbl_DIN1"
         Me.lbl_DIN1.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN1.Text = "DIN1"
         '
         'lbl_DIN2
         '
-        Me.lbl_DIN2.Location = New System.Drawing.Point(162, 698)
+        Me.lbl_DIN2.Location = New System.Drawing.Point(238, 698)
         Me.lbl_DIN2.Name = "lbl_DIN2"
         Me.lbl_DIN2.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN2.Text = "DIN2"
         '
         'lbl_DIN3
         '
-        Me.lbl_DIN3.Location = New System.Drawing.Point(318, 698)
+        Me.lbl_DIN3.Location = New System.Drawing.Point(394, 698)
         Me.lbl_DIN3.Name = "lbl_DIN3"
         Me.lbl_DIN3.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN3.Text = "DIN3"
         '
         'lbl_DIN4
         '
-        Me.lbl_DIN4.Location = New System.Drawing.Point(474, 698)
+        Me.lbl_DIN4.Location = New System.Drawing.Point(550, 698)
         Me.lbl_DIN4.Name = "lbl_DIN4"
         Me.lbl_DIN4.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN4.Text = "DIN4"
         '
         'lbl_DIN5
         '
-        Me.lbl_DIN5.Location = New System.Drawing.Point(630, 698)
+        Me.lbl_DIN5.Location = New System.Drawing.Point(706, 698)
         Me.lbl_DIN5.Name = "lbl_DIN5"
         Me.lbl_DIN5.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN5.Text = "DIN5"
         '
         'lbl_DIN6
         '
-        Me.lbl_DIN6.Location = New System.Drawing.Point(786, 698)
+        Me.lbl_DIN6.Location = New System.Drawing.Point(862, 698)
         Me.lbl_DIN6.Name = "lbl_DIN6"
         Me.lbl_DIN6.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN6.Text = "DIN6"
         '
         'lbl_DIN7
         '
-        Me.lbl_DIN7.Location = New System.Drawing.Point(942, 698)
+        Me.lbl_DIN7.Location = New System.Drawing.Point(6, 724)
         Me.lbl_DIN7.Name = "lbl_DIN7"
         Me.lbl_DIN7.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN7.Text = "DIN7"
         '
         'lbl_DIN8
         '
-        Me.lbl_DIN8.Location = New System.Drawing.Point(6, 724)
+        Me.lbl_DIN8.Location = New System.Drawing.Point(162, 724)
         Me.lbl_DIN8.Name = "lbl_DIN8"
         Me.lbl_DIN8.Size = New System.Drawing.Size(150, 20)
         Me.lbl_DIN8.Text = "DIN8"
         '
         'ComboBox_BaudRate
         '
-        Me.ComboBox_BaudRate.Location = New System.Drawing.Point(162, 724)
+        Me.ComboBox_BaudRate.Location = New System.Drawing.Point(318, 724)
         Me.ComboBox_BaudRate.Items.AddRange(New Object() {"9600", "19200", "38400"})
         Me.ComboBox_BaudRate.Name = "ComboBox_BaudRate"
         Me.ComboBox_BaudRate.Size = New System.Drawing.Size(100, 21)
         '
         'ComboBox_Com_Port
         '
-        Me.ComboBox_Com_Port.Location = New System.Drawing.Point(268, 724)
+        Me.ComboBox_Com_Port.Location = New System.Drawing.Point(424, 724)
         Me.ComboBox_Com_Port.Name = "ComboBox_Com_Port"
         Me.ComboBox_Com_Port.Size = New System.Drawing.Size(100, 21)
         '
         'lbl_ComConnection
         '
-        Me.lbl_ComConnection.Location = New System.Drawing.Point(374, 724)
+        Me.lbl_ComConnection.Location = New System.Drawing.Point(530, 724)
         Me.lbl_ComConnection.Name = "lbl_ComConnection"
         Me.lbl_ComConnection.Size = New System.Drawing.Size(150, 20)
         Me.lbl_ComConnection.Text = "ComConnection"
         '
         'lbl_BaudRate
         '
-        Me.lbl_BaudRate.Location = New System.Drawing.Point(530, 724)
+        Me.lbl_BaudRate.Location = New System.Drawing.Point(686, 724)
         Me.lbl_BaudRate.Name = "lbl_BaudRate"
         Me.lbl_BaudRate.Size = New System.Drawing.Size(150, 20)
         Me.lbl_BaudRate.Text = "BaudRate"
         '
         'lbl_reason_not_to_start
         '
-        Me.lbl_reason_not_to_start.Location = New System.Drawing.Point(686, 724)
+        Me.lbl_reason_not_to_start.Location = New System.Drawing.Point(842, 724)
         Me.lbl_reason_not_to_start.Name = "lbl_reason_not_to_start"
         Me.lbl_reason_not_to_start.Size = New System.Drawing.Size(150, 20)
         Me.lbl_reason_not_to_start.Text = "reason not to start"
         '
         'txt_IW_Reason_not_to_start
         '
-        Me.txt_IW_Reason_not_to_start.Location = New System.Drawing.Point(842, 724)
+        Me.txt_IW_Reason_not_to_start.Location = New System.Drawing.Point(998, 724)
         Me.txt_IW_Reason_not_to_start.Name = "txt_IW_Reason_not_to_start"
         Me.txt_IW_Reason_not_to_start.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Reason_not_to_start.Text = "0"
         '
         'txt_IW_Warning
         '
-        Me.txt_IW_Warning.Location = New System.Drawing.Point(918, 724)
+        Me.txt_IW_Warning.Location = New System.Drawing.Point(1074, 724)
         Me.txt_IW_Warning.Name = "txt_IW_Warning"
         Me.txt_IW_Warning.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Warning.Text = "0"
         '
         'txt_IW_Error
         '
-        Me.txt_IW_Error.Location = New System.Drawing.Point(994, 724)
+        Me.txt_IW_Error.Location = New System.Drawing.Point(1150, 724)
         Me.txt_IW_Error.Name = "txt_IW_Error"
         Me.txt_IW_Error.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Error.Text = "0"
         '
         'PB_Einschaltsperre
         '
-        Me.PB_Einschaltsperre.Location = New System.Drawing.Point(1070, 724)
+        Me.PB_Einschaltsperre.Location = New System.Drawing.Point(1226, 724)
         Me.PB_Einschaltsperre.Name = "PB_Einschaltsperre"
         Me.PB_Einschaltsperre.Size = New System.Drawing.Size(24, 24)
         Me.PB_Einschaltsperre.BackColor = System.Drawing.Color.Red
         '
         'PB_Einschaltbereit
         '
-        Me.PB_Einschaltbereit.Location = New System.Drawing.Point(1100, 724)
+        Me.PB_Einschaltbereit.Location = New System.Drawing.Point(1256, 724)
         Me.PB_Einschaltbereit.Name = "PB_Einschaltbereit"
         Me.PB_Einschaltbereit.Size = New System.Drawing.Size(24, 24)
         Me.PB_Einschaltbereit.BackColor = System.Drawing.Color.Green
@@ -5488,7 +5488,7 @@ Partial Class frm_WelletraTool
         '
         'PB_FU_laeuft
         '
-        Me.PB_FU_laeuft.Location = New System.Drawing.Point(1130, 724)
+        Me.PB_FU_laeuft.Location = New System.Drawing.Point(1286, 724)
         Me.PB_FU_laeuft.Name = "PB_FU_laeuft"
         Me.PB_FU_laeuft.Size = New System.Drawing.Size(24, 24)
         Me.PB_FU_laeuft.BackColor = System.Drawing.Color.Green
@@ -5496,14 +5496,14 @@ Partial Class frm_WelletraTool
         '
         'txt_IW_Bus_Out_5
         '
-        Me.txt_IW_Bus_Out_5.Location = New System.Drawing.Point(1160, 724)
+        Me.txt_IW_Bus_Out_5.Location = New System.Drawing.Point(6, 750)
         Me.txt_IW_Bus_Out_5.Name = "txt_IW_Bus_Out_5"
         Me.txt_IW_Bus_Out_5.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Bus_Out_5.Text = "0"
         '
         'tb_Jog_Position
         '
-        Me.tb_Jog_Position.Location = New System.Drawing.Point(1236, 724)
+        Me.tb_Jog_Position.Location = New System.Drawing.Point(82, 750)
         Me.tb_Jog_Position.Name = "tb_Jog_Position"
         Me.tb_Jog_Position.Size = New System.Drawing.Size(70, 20)
         Me.tb_Jog_Position.Text = "0"
@@ -5511,7 +5511,7 @@ Partial Class frm_WelletraTool
         '
         'Nud_Jog_Position
         '
-        Me.Nud_Jog_Position.Location = New System.Drawing.Point(6, 750)
+        Me.Nud_Jog_Position.Location = New System.Drawing.Point(158, 750)
         Me.Nud_Jog_Position.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.Nud_Jog_Position.Minimum = New Decimal(New Integer() {1000000, 0, 0, -2147483648})
         Me.Nud_Jog_Position.Name = "Nud_Jog_Position"
@@ -5520,35 +5520,35 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Motorstrom_DM
         '
-        Me.lbl_PW_Motorstrom_DM.Location = New System.Drawing.Point(92, 750)
+        Me.lbl_PW_Motorstrom_DM.Location = New System.Drawing.Point(244, 750)
         Me.lbl_PW_Motorstrom_DM.Name = "lbl_PW_Motorstrom_DM"
         Me.lbl_PW_Motorstrom_DM.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Motorstrom_DM.Text = "PW Motorstrom DM"
         '
         'lbl_PW_Motorstrom
         '
-        Me.lbl_PW_Motorstrom.Location = New System.Drawing.Point(248, 750)
+        Me.lbl_PW_Motorstrom.Location = New System.Drawing.Point(400, 750)
         Me.lbl_PW_Motorstrom.Name = "lbl_PW_Motorstrom"
         Me.lbl_PW_Motorstrom.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Motorstrom.Text = "PW Motorstrom"
         '
         'lbl_PW_Drehzahl
         '
-        Me.lbl_PW_Drehzahl.Location = New System.Drawing.Point(404, 750)
+        Me.lbl_PW_Drehzahl.Location = New System.Drawing.Point(556, 750)
         Me.lbl_PW_Drehzahl.Name = "lbl_PW_Drehzahl"
         Me.lbl_PW_Drehzahl.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Drehzahl.Text = "PW Drehzahl"
         '
         'lbl_PW_Position
         '
-        Me.lbl_PW_Position.Location = New System.Drawing.Point(560, 750)
+        Me.lbl_PW_Position.Location = New System.Drawing.Point(712, 750)
         Me.lbl_PW_Position.Name = "lbl_PW_Position"
         Me.lbl_PW_Position.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Position.Text = "PW Position"
         '
         'pb_Connected
         '
-        Me.pb_Connected.Location = New System.Drawing.Point(716, 750)
+        Me.pb_Connected.Location = New System.Drawing.Point(868, 750)
         Me.pb_Connected.Name = "pb_Connected"
         Me.pb_Connected.Size = New System.Drawing.Size(24, 24)
         Me.pb_Connected.BackColor = System.Drawing.Color.Green
@@ -5556,21 +5556,21 @@ Partial Class frm_WelletraTool
         '
         'pb_Disconnected
         '
-        Me.pb_Disconnected.Location = New System.Drawing.Point(746, 750)
+        Me.pb_Disconnected.Location = New System.Drawing.Point(898, 750)
         Me.pb_Disconnected.Name = "pb_Disconnected"
         Me.pb_Disconnected.Size = New System.Drawing.Size(24, 24)
         Me.pb_Disconnected.BackColor = System.Drawing.Color.Red
         '
         'lbl_ActiveState
         '
-        Me.lbl_ActiveState.Location = New System.Drawing.Point(776, 750)
+        Me.lbl_ActiveState.Location = New System.Drawing.Point(928, 750)
         Me.lbl_ActiveState.Name = "lbl_ActiveState"
         Me.lbl_ActiveState.Size = New System.Drawing.Size(150, 20)
         Me.lbl_ActiveState.Text = "ActiveState"
         '
         'pb_Errors
         '
-        Me.pb_Errors.Location = New System.Drawing.Point(932, 750)
+        Me.pb_Errors.Location = New System.Drawing.Point(1084, 750)
         Me.pb_Errors.Name = "pb_Errors"
         Me.pb_Errors.Size = New System.Drawing.Size(24, 24)
         Me.pb_Errors.BackColor = System.Drawing.Color.Red
@@ -5578,42 +5578,42 @@ Partial Class frm_WelletraTool
         '
         'txt_IW_Motorstrom_DM
         '
-        Me.txt_IW_Motorstrom_DM.Location = New System.Drawing.Point(962, 750)
+        Me.txt_IW_Motorstrom_DM.Location = New System.Drawing.Point(1114, 750)
         Me.txt_IW_Motorstrom_DM.Name = "txt_IW_Motorstrom_DM"
         Me.txt_IW_Motorstrom_DM.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Motorstrom_DM.Text = "0"
         '
         'txt_IW_Motorstrom
         '
-        Me.txt_IW_Motorstrom.Location = New System.Drawing.Point(1038, 750)
+        Me.txt_IW_Motorstrom.Location = New System.Drawing.Point(1190, 750)
         Me.txt_IW_Motorstrom.Name = "txt_IW_Motorstrom"
         Me.txt_IW_Motorstrom.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Motorstrom.Text = "0"
         '
         'txt_IW_Drehzahl
         '
-        Me.txt_IW_Drehzahl.Location = New System.Drawing.Point(1114, 750)
+        Me.txt_IW_Drehzahl.Location = New System.Drawing.Point(6, 776)
         Me.txt_IW_Drehzahl.Name = "txt_IW_Drehzahl"
         Me.txt_IW_Drehzahl.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Drehzahl.Text = "0"
         '
         'txt_IW_Position
         '
-        Me.txt_IW_Position.Location = New System.Drawing.Point(1190, 750)
+        Me.txt_IW_Position.Location = New System.Drawing.Point(82, 776)
         Me.txt_IW_Position.Name = "txt_IW_Position"
         Me.txt_IW_Position.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Position.Text = "0"
         '
         'lbl_Data_Transfer_State
         '
-        Me.lbl_Data_Transfer_State.Location = New System.Drawing.Point(6, 776)
+        Me.lbl_Data_Transfer_State.Location = New System.Drawing.Point(158, 776)
         Me.lbl_Data_Transfer_State.Name = "lbl_Data_Transfer_State"
         Me.lbl_Data_Transfer_State.Size = New System.Drawing.Size(150, 20)
         Me.lbl_Data_Transfer_State.Text = "Data Transfer State"
         '
         'pb_Data_Transfer_left_hand
         '
-        Me.pb_Data_Transfer_left_hand.Location = New System.Drawing.Point(162, 776)
+        Me.pb_Data_Transfer_left_hand.Location = New System.Drawing.Point(314, 776)
         Me.pb_Data_Transfer_left_hand.Name = "pb_Data_Transfer_left_hand"
         Me.pb_Data_Transfer_left_hand.Size = New System.Drawing.Size(24, 24)
         Me.pb_Data_Transfer_left_hand.BackColor = System.Drawing.Color.Silver
@@ -5621,7 +5621,7 @@ Partial Class frm_WelletraTool
         '
         'pb_Data_Transfer_right_hand
         '
-        Me.pb_Data_Transfer_right_hand.Location = New System.Drawing.Point(192, 776)
+        Me.pb_Data_Transfer_right_hand.Location = New System.Drawing.Point(344, 776)
         Me.pb_Data_Transfer_right_hand.Name = "pb_Data_Transfer_right_hand"
         Me.pb_Data_Transfer_right_hand.Size = New System.Drawing.Size(24, 24)
         Me.pb_Data_Transfer_right_hand.BackColor = System.Drawing.Color.Silver
@@ -5629,14 +5629,14 @@ Partial Class frm_WelletraTool
         '
         'txt_SP_Position
         '
-        Me.txt_SP_Position.Location = New System.Drawing.Point(222, 776)
+        Me.txt_SP_Position.Location = New System.Drawing.Point(374, 776)
         Me.txt_SP_Position.Name = "txt_SP_Position"
         Me.txt_SP_Position.Size = New System.Drawing.Size(70, 20)
         Me.txt_SP_Position.Text = "0"
         '
         'lbl_SP_PW_Position
         '
-        Me.lbl_SP_PW_Position.Location = New System.Drawing.Point(298, 776)
+        Me.lbl_SP_PW_Position.Location = New System.Drawing.Point(450, 776)
         Me.lbl_SP_PW_Position.Name = "lbl_SP_PW_Position"
         Me.lbl_SP_PW_Position.Size = New System.Drawing.Size(150, 20)
         Me.lbl_SP_PW_Position.Text = "SP PW Position"
