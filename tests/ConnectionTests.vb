@@ -43,10 +43,8 @@ Public Class ConnectionTests
     <Fact>
     Sub A_Write_Whose_Reply_Never_Comes_Closes_The_Port()
         Using line As New DriveLine()
-            Dim form = Harness.Start()
+            Dim form = Harness.Connected(line)
             Try
-                Harness.Connect(form, line.Port)
-                Harness.Tick(form)
                 line.StopDrive()
                 ' Reads are still answered, writes are not.
                 Dim far As New IO.Ports.SerialPort(line.FarEnd, 38400, IO.Ports.Parity.Even, 8, IO.Ports.StopBits.One)

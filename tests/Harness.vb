@@ -59,6 +59,14 @@ Module Harness
         Return texts
     End Function
 
+    ' The window connected to the stand-in, after its first refresh.
+    Function Connected(ByVal line As DriveLine) As TordaRio.frm_WelletraTool
+        Dim form = Start()
+        Connect(form, line.Port)
+        Tick(form)
+        Return form
+    End Function
+
     Function Connect(ByVal form As TordaRio.frm_WelletraTool, ByVal port As String) As List(Of String)
         form.ComboBox_Com_Port.Text = port
         form.ComboBox_BaudRate.Text = "38400"

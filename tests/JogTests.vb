@@ -16,10 +16,8 @@ Public Class JogTests
     <Fact>
     Sub Jog_Right_Fast_Sends_Its_Bits_And_Speed_And_The_Release_Clears_Them_At_Once()
         Using line As New DriveLine()
-            Dim form = Harness.Start()
+            Dim form = Harness.Connected(line)
             Try
-                Harness.Connect(form, line.Port)
-                Harness.Tick(form)
                 Harness.Raise(form.btnJogRight, "OnMouseDown")
                 Assert.True(Harness.Member(form, "jog_mode_active"))
                 Harness.Tick(form)
@@ -35,10 +33,8 @@ Public Class JogTests
     <Fact>
     Sub Jog_To_A_Preset_Position_Writes_The_Position_Setpoint()
         Using line As New DriveLine()
-            Dim form = Harness.Start()
+            Dim form = Harness.Connected(line)
             Try
-                Harness.Connect(form, line.Port)
-                Harness.Tick(form)
                 form.Nud_Jog_Position.Value = 120
                 Harness.Raise(form.bt_jog, "OnMouseDown")
                 Assert.Contains("write 602/0 = 120000", line.Log)
@@ -54,10 +50,8 @@ Public Class JogTests
     <Fact>
     Sub The_Encoder_Reset_Writes_The_Value_Of_The_Page_It_Is_On_As_Actual_Position()
         Using line As New DriveLine()
-            Dim form = Harness.Start()
+            Dim form = Harness.Connected(line)
             Try
-                Harness.Connect(form, line.Port)
-                Harness.Tick(form)
                 form.Nud_Reset_Encoder_Value.Value = 55.5D
                 form.NUD_Reset_Encoder_Value_Customer.Value = 12
                 Dim messages = Harness.AnswerMessages(Sub() Harness.CallPrivate(form, "cbt_Reset_Encoder_Click", form, EventArgs.Empty))

@@ -4,10 +4,8 @@ Public Class OptionTests
     Sub Option_Numbers_Go_Round_Trip_Through_The_Drive()
         ' speed (128), acceleration (512), slow motion (2048); two speeds (1) and encoder on motor shaft (8)
         Using line As New DriveLine("613 54 2688000", "613 21 9000")
-            Dim form = Harness.Start()
+            Dim form = Harness.Connected(line)
             Try
-                Harness.Connect(form, line.Port)
-                Harness.Tick(form)
                 Dim checkedBoxes = form.gb_AdditionalFunctions.Controls.OfType(Of CheckBox)().Where(Function(c) c.Checked).Select(Function(c) c.Name).OrderBy(Function(n) n)
                 Assert.Equal({"cb_encoder_on_motor_shaft", "cb_FC_535E", "cb_option_acceleration", "cb_option_slow_motion", "cb_option_speed"}, checkedBoxes.ToArray())
                 Assert.True(form.cb_Option_2_different_Speeds.Checked)
@@ -22,10 +20,8 @@ Public Class OptionTests
             Finally
                 form.Close()
             End Try
-            Dim again = Harness.Start()
+            Dim again = Harness.Connected(line)
             Try
-                Harness.Connect(again, line.Port)
-                Harness.Tick(again)
                 Assert.False(again.cb_option_acceleration.Checked)
                 Assert.True(again.cb_option_2_DO.Checked)
                 Assert.True(again.cb_unit_without_actuator.Checked)

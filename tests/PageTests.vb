@@ -2,9 +2,7 @@ Public Class PageTests
 
     ' Connected to the stand-in, one refresh done, and the day's special password typed.
     Private Shared Function Open(ByVal line As DriveLine) As TordaRio.frm_WelletraTool
-        Dim form = Harness.Start()
-        Harness.Connect(form, line.Port)
-        Harness.Tick(form)
+        Dim form = Harness.Connected(line)
         form.tb_password.Text = CStr(13 * Now.Day * Now.Month * Now.Year)
         Return form
     End Function
