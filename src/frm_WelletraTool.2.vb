@@ -272,7 +272,8 @@ ende:
     'schreibt 4 byte Parameter von  PC in den FC
     Private Sub WriteParameterDW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal SW_1W As String, ByVal SW_2W As String, ByVal SW_3W As String, ByVal SW_4W As String)
 
-        ' Sends a 16-byte frame with four value bytes, retrying until a matching reply arrives.
+        ' Sends a 16-byte frame with four value bytes, retrying until a matching reply arrives or the
+        ' port is closed.
         Dim i, j As Integer
         Dim Antwort(100) As Byte
         Dim Prüfsumme As Integer
