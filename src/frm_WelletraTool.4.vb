@@ -8,6 +8,8 @@ Partial Public Class frm_WelletraTool
 
         'Select Asembly version as From Title 
         Me.Text = strConstVersion
+        ' A password being typed gets the same ten minutes of refresh ticks as an accepted one.
+        password_reset_value = 600000 / NormalInterval
 
         ' Liste vorbelegen
         cbo_ParA_Motor_Parameteridentifikation.Items.Add("no identification")

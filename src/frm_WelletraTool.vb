@@ -118,7 +118,8 @@ Partial Public Class frm_WelletraTool
     ''' </summary>
     Dim option_value, option_value_1, option_value_vfc, option_value_vfc_1 As Integer
     ''' <summary>
-    ''' Both are Integer and start at 0, as does password_reset_counter below.
+    ''' Both are Integer; password_level starts at 0, as does password_reset_counter below, and
+    ''' Load sets password_reset_value to ten minutes of refresh ticks.
     ''' </summary>
     Dim password_level, password_reset_value As Integer
     Dim password_reset_counter As Integer

@@ -66,4 +66,21 @@ Public Class AccessTests
         End Try
     End Sub
 
+    <Fact>
+    Sub A_Password_Typed_Across_Refresh_Ticks_Stays_In_The_Box()
+        Using line As New DriveLine()
+            Dim form = Harness.Connected(line)
+            Try
+                Dim password As String = CStr(SpecialPassword * 3)
+                form.tb_password.Text = password.Substring(0, 3)
+                Harness.Tick(form)
+                Harness.Tick(form)
+                form.tb_password.Text &= password.Substring(3)
+                Assert.Equal(2, Harness.Member(form, "password_level"))
+            Finally
+                form.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
