@@ -1930,7 +1930,7 @@ Partial Class frm_WelletraTool
         '
         'nud_PME_Parameter_Wert
         '
-        Me.nud_PME_Parameter_Wert.Location = New System.Drawing.Point(630, 6)
+        Me.nud_PME_Parameter_Wert.Location = New System.Drawing.Point(234, 306)
         Me.nud_PME_Parameter_Wert.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.nud_PME_Parameter_Wert.Minimum = New Decimal(New Integer() {1000000, 0, 0, -2147483648})
         Me.nud_PME_Parameter_Wert.Name = "nud_PME_Parameter_Wert"
@@ -1938,7 +1938,7 @@ Partial Class frm_WelletraTool
         '
         'nud_PME_Parameter_Faktor
         '
-        Me.nud_PME_Parameter_Faktor.Location = New System.Drawing.Point(716, 6)
+        Me.nud_PME_Parameter_Faktor.Location = New System.Drawing.Point(320, 306)
         Me.nud_PME_Parameter_Faktor.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.nud_PME_Parameter_Faktor.Minimum = New Decimal(New Integer() {1000000, 0, 0, -2147483648})
         Me.nud_PME_Parameter_Faktor.Name = "nud_PME_Parameter_Faktor"
@@ -1947,14 +1947,14 @@ Partial Class frm_WelletraTool
         '
         'lbl_Parameter_Wert
         '
-        Me.lbl_Parameter_Wert.Location = New System.Drawing.Point(6, 32)
+        Me.lbl_Parameter_Wert.Location = New System.Drawing.Point(6, 306)
         Me.lbl_Parameter_Wert.Name = "lbl_Parameter_Wert"
         Me.lbl_Parameter_Wert.Size = New System.Drawing.Size(150, 20)
         Me.lbl_Parameter_Wert.Text = "Parameter Wert"
         '
         'txt_IW_Parameter_Wert
         '
-        Me.txt_IW_Parameter_Wert.Location = New System.Drawing.Point(162, 32)
+        Me.txt_IW_Parameter_Wert.Location = New System.Drawing.Point(160, 306)
         Me.txt_IW_Parameter_Wert.Name = "txt_IW_Parameter_Wert"
         Me.txt_IW_Parameter_Wert.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Parameter_Wert.Text = "0"
@@ -2099,7 +2099,7 @@ Partial Class frm_WelletraTool
         '
         'nud_PME_Parameter_Subadresse
         '
-        Me.nud_PME_Parameter_Subadresse.Location = New System.Drawing.Point(642, 84)
+        Me.nud_PME_Parameter_Subadresse.Location = New System.Drawing.Point(246, 280)
         Me.nud_PME_Parameter_Subadresse.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.nud_PME_Parameter_Subadresse.Minimum = New Decimal(New Integer() {1000000, 0, 0, -2147483648})
         Me.nud_PME_Parameter_Subadresse.Name = "nud_PME_Parameter_Subadresse"
@@ -2107,7 +2107,7 @@ Partial Class frm_WelletraTool
         '
         'nud_PME_Parameter_Adresse
         '
-        Me.nud_PME_Parameter_Adresse.Location = New System.Drawing.Point(728, 84)
+        Me.nud_PME_Parameter_Adresse.Location = New System.Drawing.Point(160, 280)
         Me.nud_PME_Parameter_Adresse.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.nud_PME_Parameter_Adresse.Minimum = New Decimal(New Integer() {1000000, 0, 0, -2147483648})
         Me.nud_PME_Parameter_Adresse.Name = "nud_PME_Parameter_Adresse"
@@ -2115,7 +2115,7 @@ Partial Class frm_WelletraTool
         '
         'lbl_Parameter_Adresse
         '
-        Me.lbl_Parameter_Adresse.Location = New System.Drawing.Point(6, 110)
+        Me.lbl_Parameter_Adresse.Location = New System.Drawing.Point(6, 280)
         Me.lbl_Parameter_Adresse.Name = "lbl_Parameter_Adresse"
         Me.lbl_Parameter_Adresse.Size = New System.Drawing.Size(150, 20)
         Me.lbl_Parameter_Adresse.Text = "Parameter Adresse"
@@ -2299,18 +2299,18 @@ Partial Class frm_WelletraTool
         '
         'cbt_CustAdvSett_Send_Special_Parameter_W
         '
-        Me.cbt_CustAdvSett_Send_Special_Parameter_W.Location = New System.Drawing.Point(716, 214)
+        Me.cbt_CustAdvSett_Send_Special_Parameter_W.Location = New System.Drawing.Point(532, 305)
         Me.cbt_CustAdvSett_Send_Special_Parameter_W.Name = "cbt_CustAdvSett_Send_Special_Parameter_W"
         Me.cbt_CustAdvSett_Send_Special_Parameter_W.Size = New System.Drawing.Size(120, 23)
-        Me.cbt_CustAdvSett_Send_Special_Parameter_W.Text = "CustAdvSett Send Special Parameter W"
+        Me.cbt_CustAdvSett_Send_Special_Parameter_W.Text = "Send Parameter W"
         Me.cbt_CustAdvSett_Send_Special_Parameter_W.Enabled = False
         '
         'cbt_CustAdvSett_Send_Special_Parameter_DW
         '
-        Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Location = New System.Drawing.Point(842, 214)
+        Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Location = New System.Drawing.Point(406, 305)
         Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Name = "cbt_CustAdvSett_Send_Special_Parameter_DW"
         Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Size = New System.Drawing.Size(120, 23)
-        Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Text = "CustAdvSett Send Special Parameter DW"
+        Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Text = "Send Parameter DW"
         Me.cbt_CustAdvSett_Send_Special_Parameter_DW.Enabled = False
         '
         'cbt_CustAdvSett_Cancel
@@ -3289,7 +3289,7 @@ Partial Class frm_WelletraTool
         '
         'Lb_IP_Adress_Set
         '
-        Me.Lb_IP_Adress_Set.Location = New System.Drawing.Point(6, 474)
+        Me.Lb_IP_Adress_Set.Location = New System.Drawing.Point(6, 500)
         Me.Lb_IP_Adress_Set.Name = "Lb_IP_Adress_Set"
         Me.Lb_IP_Adress_Set.Size = New System.Drawing.Size(150, 20)
         Me.Lb_IP_Adress_Set.Text = "IP Adress Set"
@@ -3297,7 +3297,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_4
         '
-        Me.tb_Sub_Net_4.Location = New System.Drawing.Point(162, 474)
+        Me.tb_Sub_Net_4.Location = New System.Drawing.Point(688, 474)
         Me.tb_Sub_Net_4.Name = "tb_Sub_Net_4"
         Me.tb_Sub_Net_4.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_4.Text = "0"
@@ -3305,7 +3305,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_3
         '
-        Me.tb_Sub_Net_3.Location = New System.Drawing.Point(238, 474)
+        Me.tb_Sub_Net_3.Location = New System.Drawing.Point(614, 474)
         Me.tb_Sub_Net_3.Name = "tb_Sub_Net_3"
         Me.tb_Sub_Net_3.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_3.Text = "0"
@@ -3313,7 +3313,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_2
         '
-        Me.tb_Sub_Net_2.Location = New System.Drawing.Point(314, 474)
+        Me.tb_Sub_Net_2.Location = New System.Drawing.Point(540, 474)
         Me.tb_Sub_Net_2.Name = "tb_Sub_Net_2"
         Me.tb_Sub_Net_2.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_2.Text = "0"
@@ -3321,7 +3321,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_1
         '
-        Me.tb_Sub_Net_1.Location = New System.Drawing.Point(390, 474)
+        Me.tb_Sub_Net_1.Location = New System.Drawing.Point(466, 474)
         Me.tb_Sub_Net_1.Name = "tb_Sub_Net_1"
         Me.tb_Sub_Net_1.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_1.Text = "0"
@@ -3329,7 +3329,7 @@ Partial Class frm_WelletraTool
         '
         'Lb_IP_Adress_ACT
         '
-        Me.Lb_IP_Adress_ACT.Location = New System.Drawing.Point(466, 474)
+        Me.Lb_IP_Adress_ACT.Location = New System.Drawing.Point(6, 474)
         Me.Lb_IP_Adress_ACT.Name = "Lb_IP_Adress_ACT"
         Me.Lb_IP_Adress_ACT.Size = New System.Drawing.Size(150, 20)
         Me.Lb_IP_Adress_ACT.Text = "IP Adress ACT"
@@ -3337,7 +3337,7 @@ Partial Class frm_WelletraTool
         '
         'tb_IP_4
         '
-        Me.tb_IP_4.Location = New System.Drawing.Point(622, 474)
+        Me.tb_IP_4.Location = New System.Drawing.Point(382, 474)
         Me.tb_IP_4.Name = "tb_IP_4"
         Me.tb_IP_4.Size = New System.Drawing.Size(70, 20)
         Me.tb_IP_4.Text = "0"
@@ -3345,7 +3345,7 @@ Partial Class frm_WelletraTool
         '
         'tb_IP_3
         '
-        Me.tb_IP_3.Location = New System.Drawing.Point(698, 474)
+        Me.tb_IP_3.Location = New System.Drawing.Point(308, 474)
         Me.tb_IP_3.Name = "tb_IP_3"
         Me.tb_IP_3.Size = New System.Drawing.Size(70, 20)
         Me.tb_IP_3.Text = "0"
@@ -3353,7 +3353,7 @@ Partial Class frm_WelletraTool
         '
         'tb_IP_2
         '
-        Me.tb_IP_2.Location = New System.Drawing.Point(774, 474)
+        Me.tb_IP_2.Location = New System.Drawing.Point(234, 474)
         Me.tb_IP_2.Name = "tb_IP_2"
         Me.tb_IP_2.Size = New System.Drawing.Size(70, 20)
         Me.tb_IP_2.Text = "0"
@@ -3361,7 +3361,7 @@ Partial Class frm_WelletraTool
         '
         'tb_IP_1
         '
-        Me.tb_IP_1.Location = New System.Drawing.Point(850, 474)
+        Me.tb_IP_1.Location = New System.Drawing.Point(160, 474)
         Me.tb_IP_1.Name = "tb_IP_1"
         Me.tb_IP_1.Size = New System.Drawing.Size(70, 20)
         Me.tb_IP_1.Text = "0"
@@ -3369,7 +3369,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_Set_4
         '
-        Me.tb_Sub_Net_Set_4.Location = New System.Drawing.Point(926, 474)
+        Me.tb_Sub_Net_Set_4.Location = New System.Drawing.Point(688, 500)
         Me.tb_Sub_Net_Set_4.Name = "tb_Sub_Net_Set_4"
         Me.tb_Sub_Net_Set_4.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_Set_4.Text = "0"
@@ -3377,7 +3377,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_Set_3
         '
-        Me.tb_Sub_Net_Set_3.Location = New System.Drawing.Point(6, 500)
+        Me.tb_Sub_Net_Set_3.Location = New System.Drawing.Point(614, 500)
         Me.tb_Sub_Net_Set_3.Name = "tb_Sub_Net_Set_3"
         Me.tb_Sub_Net_Set_3.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_Set_3.Text = "0"
@@ -3385,7 +3385,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_Set_2
         '
-        Me.tb_Sub_Net_Set_2.Location = New System.Drawing.Point(82, 500)
+        Me.tb_Sub_Net_Set_2.Location = New System.Drawing.Point(540, 500)
         Me.tb_Sub_Net_Set_2.Name = "tb_Sub_Net_Set_2"
         Me.tb_Sub_Net_Set_2.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_Set_2.Text = "0"
@@ -3393,7 +3393,7 @@ Partial Class frm_WelletraTool
         '
         'tb_Sub_Net_Set_1
         '
-        Me.tb_Sub_Net_Set_1.Location = New System.Drawing.Point(158, 500)
+        Me.tb_Sub_Net_Set_1.Location = New System.Drawing.Point(466, 500)
         Me.tb_Sub_Net_Set_1.Name = "tb_Sub_Net_Set_1"
         Me.tb_Sub_Net_Set_1.Size = New System.Drawing.Size(70, 20)
         Me.tb_Sub_Net_Set_1.Text = "0"
@@ -3401,7 +3401,7 @@ Partial Class frm_WelletraTool
         '
         'tb_ip_set_4
         '
-        Me.tb_ip_set_4.Location = New System.Drawing.Point(234, 500)
+        Me.tb_ip_set_4.Location = New System.Drawing.Point(382, 500)
         Me.tb_ip_set_4.Name = "tb_ip_set_4"
         Me.tb_ip_set_4.Size = New System.Drawing.Size(70, 20)
         Me.tb_ip_set_4.Text = "0"
@@ -3409,7 +3409,7 @@ Partial Class frm_WelletraTool
         '
         'tb_ip_set_3
         '
-        Me.tb_ip_set_3.Location = New System.Drawing.Point(310, 500)
+        Me.tb_ip_set_3.Location = New System.Drawing.Point(308, 500)
         Me.tb_ip_set_3.Name = "tb_ip_set_3"
         Me.tb_ip_set_3.Size = New System.Drawing.Size(70, 20)
         Me.tb_ip_set_3.Text = "0"
@@ -3417,7 +3417,7 @@ Partial Class frm_WelletraTool
         '
         'tb_ip_set_2
         '
-        Me.tb_ip_set_2.Location = New System.Drawing.Point(386, 500)
+        Me.tb_ip_set_2.Location = New System.Drawing.Point(234, 500)
         Me.tb_ip_set_2.Name = "tb_ip_set_2"
         Me.tb_ip_set_2.Size = New System.Drawing.Size(70, 20)
         Me.tb_ip_set_2.Text = "0"
@@ -3425,7 +3425,7 @@ Partial Class frm_WelletraTool
         '
         'tb_ip_set_1
         '
-        Me.tb_ip_set_1.Location = New System.Drawing.Point(462, 500)
+        Me.tb_ip_set_1.Location = New System.Drawing.Point(160, 500)
         Me.tb_ip_set_1.Name = "tb_ip_set_1"
         Me.tb_ip_set_1.Size = New System.Drawing.Size(70, 20)
         Me.tb_ip_set_1.Text = "0"
@@ -3433,14 +3433,14 @@ Partial Class frm_WelletraTool
         '
         'cb_PROFINET
         '
-        Me.cb_PROFINET.Location = New System.Drawing.Point(538, 500)
+        Me.cb_PROFINET.Location = New System.Drawing.Point(258, 526)
         Me.cb_PROFINET.Name = "cb_PROFINET"
         Me.cb_PROFINET.Size = New System.Drawing.Size(190, 20)
         Me.cb_PROFINET.Text = "PROFINET"
         '
         'cb_PROFIBUS
         '
-        Me.cb_PROFIBUS.Location = New System.Drawing.Point(734, 500)
+        Me.cb_PROFIBUS.Location = New System.Drawing.Point(454, 526)
         Me.cb_PROFIBUS.Name = "cb_PROFIBUS"
         Me.cb_PROFIBUS.Size = New System.Drawing.Size(190, 20)
         Me.cb_PROFIBUS.Text = "PROFIBUS"
@@ -3461,7 +3461,7 @@ Partial Class frm_WelletraTool
         '
         'cbt_IP_Set
         '
-        Me.cbt_IP_Set.Location = New System.Drawing.Point(258, 526)
+        Me.cbt_IP_Set.Location = New System.Drawing.Point(772, 499)
         Me.cbt_IP_Set.Name = "cbt_IP_Set"
         Me.cbt_IP_Set.Size = New System.Drawing.Size(120, 23)
         Me.cbt_IP_Set.Text = "IP Set"
@@ -5193,41 +5193,41 @@ Partial Class frm_WelletraTool
         '
         'txt_IW_Digitale_Eingaenge
         '
-        Me.txt_IW_Digitale_Eingaenge.Location = New System.Drawing.Point(6, 646)
+        Me.txt_IW_Digitale_Eingaenge.Location = New System.Drawing.Point(160, 762)
         Me.txt_IW_Digitale_Eingaenge.Name = "txt_IW_Digitale_Eingaenge"
         Me.txt_IW_Digitale_Eingaenge.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge
         '
-        Me.txt_IW_Digitale_Ausgaenge.Location = New System.Drawing.Point(82, 646)
+        Me.txt_IW_Digitale_Ausgaenge.Location = New System.Drawing.Point(160, 790)
         Me.txt_IW_Digitale_Ausgaenge.Name = "txt_IW_Digitale_Ausgaenge"
         Me.txt_IW_Digitale_Ausgaenge.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge.Text = "0"
         '
         'lbl_Digital_Outputs
         '
-        Me.lbl_Digital_Outputs.Location = New System.Drawing.Point(158, 646)
+        Me.lbl_Digital_Outputs.Location = New System.Drawing.Point(6, 790)
         Me.lbl_Digital_Outputs.Name = "lbl_Digital_Outputs"
         Me.lbl_Digital_Outputs.Size = New System.Drawing.Size(150, 20)
         Me.lbl_Digital_Outputs.Text = "Digital Outputs"
         '
         'lbl_Digital_Inputs
         '
-        Me.lbl_Digital_Inputs.Location = New System.Drawing.Point(314, 646)
+        Me.lbl_Digital_Inputs.Location = New System.Drawing.Point(6, 762)
         Me.lbl_Digital_Inputs.Name = "lbl_Digital_Inputs"
         Me.lbl_Digital_Inputs.Size = New System.Drawing.Size(150, 20)
         Me.lbl_Digital_Inputs.Text = "Digital Inputs"
         '
         'txt_Type_FC_Online
         '
-        Me.txt_Type_FC_Online.Location = New System.Drawing.Point(470, 646)
+        Me.txt_Type_FC_Online.Location = New System.Drawing.Point(978, 650)
         Me.txt_Type_FC_Online.Name = "txt_Type_FC_Online"
         Me.txt_Type_FC_Online.Size = New System.Drawing.Size(70, 20)
         '
         'Label70
         '
-        Me.Label70.Location = New System.Drawing.Point(546, 646)
+        Me.Label70.Location = New System.Drawing.Point(466, 734)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(260, 20)
         Me.Label70.Text = "Label70"
@@ -5235,7 +5235,7 @@ Partial Class frm_WelletraTool
         '
         'CB_Bigger_Range
         '
-        Me.CB_Bigger_Range.Location = New System.Drawing.Point(812, 646)
+        Me.CB_Bigger_Range.Location = New System.Drawing.Point(730, 734)
         Me.CB_Bigger_Range.Name = "CB_Bigger_Range"
         Me.CB_Bigger_Range.Size = New System.Drawing.Size(190, 20)
         Me.CB_Bigger_Range.Text = "Bigger Range"
@@ -5243,244 +5243,244 @@ Partial Class frm_WelletraTool
         '
         'lbl_ComPort
         '
-        Me.lbl_ComPort.Location = New System.Drawing.Point(6, 672)
+        Me.lbl_ComPort.Location = New System.Drawing.Point(6, 650)
         Me.lbl_ComPort.Name = "lbl_ComPort"
         Me.lbl_ComPort.Size = New System.Drawing.Size(150, 20)
         Me.lbl_ComPort.Text = "ComPort"
         '
         'txt_IW_Digitale_Eingaenge_DIN4
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN4.Location = New System.Drawing.Point(162, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN4.Location = New System.Drawing.Point(642, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN4.Name = "txt_IW_Digitale_Eingaenge_DIN4"
         Me.txt_IW_Digitale_Eingaenge_DIN4.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN4.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN1
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN1.Location = New System.Drawing.Point(238, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN1.Location = New System.Drawing.Point(282, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN1.Name = "txt_IW_Digitale_Eingaenge_DIN1"
         Me.txt_IW_Digitale_Eingaenge_DIN1.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN1.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN2
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN2.Location = New System.Drawing.Point(314, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN2.Location = New System.Drawing.Point(402, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN2.Name = "txt_IW_Digitale_Eingaenge_DIN2"
         Me.txt_IW_Digitale_Eingaenge_DIN2.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN2.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN3
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN3.Location = New System.Drawing.Point(390, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN3.Location = New System.Drawing.Point(522, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN3.Name = "txt_IW_Digitale_Eingaenge_DIN3"
         Me.txt_IW_Digitale_Eingaenge_DIN3.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN3.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN5
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN5.Location = New System.Drawing.Point(466, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN5.Location = New System.Drawing.Point(762, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN5.Name = "txt_IW_Digitale_Eingaenge_DIN5"
         Me.txt_IW_Digitale_Eingaenge_DIN5.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN5.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN6
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN6.Location = New System.Drawing.Point(542, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN6.Location = New System.Drawing.Point(882, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN6.Name = "txt_IW_Digitale_Eingaenge_DIN6"
         Me.txt_IW_Digitale_Eingaenge_DIN6.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN6.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN7
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN7.Location = New System.Drawing.Point(618, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN7.Location = New System.Drawing.Point(1002, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN7.Name = "txt_IW_Digitale_Eingaenge_DIN7"
         Me.txt_IW_Digitale_Eingaenge_DIN7.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN7.Text = "0"
         '
         'txt_IW_Digitale_Eingaenge_DIN8
         '
-        Me.txt_IW_Digitale_Eingaenge_DIN8.Location = New System.Drawing.Point(694, 672)
+        Me.txt_IW_Digitale_Eingaenge_DIN8.Location = New System.Drawing.Point(1122, 762)
         Me.txt_IW_Digitale_Eingaenge_DIN8.Name = "txt_IW_Digitale_Eingaenge_DIN8"
         Me.txt_IW_Digitale_Eingaenge_DIN8.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Eingaenge_DIN8.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT8
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT8.Location = New System.Drawing.Point(770, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT8.Location = New System.Drawing.Point(1122, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT8.Name = "txt_IW_Digitale_Ausgaenge_DOUT8"
         Me.txt_IW_Digitale_Ausgaenge_DOUT8.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT8.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT7
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT7.Location = New System.Drawing.Point(846, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT7.Location = New System.Drawing.Point(1002, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT7.Name = "txt_IW_Digitale_Ausgaenge_DOUT7"
         Me.txt_IW_Digitale_Ausgaenge_DOUT7.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT7.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT6
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT6.Location = New System.Drawing.Point(922, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT6.Location = New System.Drawing.Point(882, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT6.Name = "txt_IW_Digitale_Ausgaenge_DOUT6"
         Me.txt_IW_Digitale_Ausgaenge_DOUT6.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT6.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT5
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT5.Location = New System.Drawing.Point(998, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT5.Location = New System.Drawing.Point(762, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT5.Name = "txt_IW_Digitale_Ausgaenge_DOUT5"
         Me.txt_IW_Digitale_Ausgaenge_DOUT5.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT5.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT4
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT4.Location = New System.Drawing.Point(1074, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT4.Location = New System.Drawing.Point(642, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT4.Name = "txt_IW_Digitale_Ausgaenge_DOUT4"
         Me.txt_IW_Digitale_Ausgaenge_DOUT4.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT4.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT3
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT3.Location = New System.Drawing.Point(1150, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT3.Location = New System.Drawing.Point(522, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT3.Name = "txt_IW_Digitale_Ausgaenge_DOUT3"
         Me.txt_IW_Digitale_Ausgaenge_DOUT3.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT3.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT2
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT2.Location = New System.Drawing.Point(1226, 672)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT2.Location = New System.Drawing.Point(402, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT2.Name = "txt_IW_Digitale_Ausgaenge_DOUT2"
         Me.txt_IW_Digitale_Ausgaenge_DOUT2.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT2.Text = "0"
         '
         'txt_IW_Digitale_Ausgaenge_DOUT1
         '
-        Me.txt_IW_Digitale_Ausgaenge_DOUT1.Location = New System.Drawing.Point(6, 698)
+        Me.txt_IW_Digitale_Ausgaenge_DOUT1.Location = New System.Drawing.Point(282, 790)
         Me.txt_IW_Digitale_Ausgaenge_DOUT1.Name = "txt_IW_Digitale_Ausgaenge_DOUT1"
         Me.txt_IW_Digitale_Ausgaenge_DOUT1.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Digitale_Ausgaenge_DOUT1.Text = "0"
         '
         'lbl_DIN1
         '
-        Me.lbl_DIN1.Location = New System.Drawing.Point(82, 698)
+        Me.lbl_DIN1.Location = New System.Drawing.Point(240, 762)
         Me.lbl_DIN1.Name = "lbl_DIN1"
-        Me.lbl_DIN1.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN1.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN1.Text = "DIN1"
         '
         'lbl_DIN2
         '
-        Me.lbl_DIN2.Location = New System.Drawing.Point(238, 698)
+        Me.lbl_DIN2.Location = New System.Drawing.Point(360, 762)
         Me.lbl_DIN2.Name = "lbl_DIN2"
-        Me.lbl_DIN2.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN2.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN2.Text = "DIN2"
         '
         'lbl_DIN3
         '
-        Me.lbl_DIN3.Location = New System.Drawing.Point(394, 698)
+        Me.lbl_DIN3.Location = New System.Drawing.Point(480, 762)
         Me.lbl_DIN3.Name = "lbl_DIN3"
-        Me.lbl_DIN3.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN3.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN3.Text = "DIN3"
         '
         'lbl_DIN4
         '
-        Me.lbl_DIN4.Location = New System.Drawing.Point(550, 698)
+        Me.lbl_DIN4.Location = New System.Drawing.Point(600, 762)
         Me.lbl_DIN4.Name = "lbl_DIN4"
-        Me.lbl_DIN4.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN4.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN4.Text = "DIN4"
         '
         'lbl_DIN5
         '
-        Me.lbl_DIN5.Location = New System.Drawing.Point(706, 698)
+        Me.lbl_DIN5.Location = New System.Drawing.Point(720, 762)
         Me.lbl_DIN5.Name = "lbl_DIN5"
-        Me.lbl_DIN5.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN5.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN5.Text = "DIN5"
         '
         'lbl_DIN6
         '
-        Me.lbl_DIN6.Location = New System.Drawing.Point(862, 698)
+        Me.lbl_DIN6.Location = New System.Drawing.Point(840, 762)
         Me.lbl_DIN6.Name = "lbl_DIN6"
-        Me.lbl_DIN6.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN6.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN6.Text = "DIN6"
         '
         'lbl_DIN7
         '
-        Me.lbl_DIN7.Location = New System.Drawing.Point(6, 724)
+        Me.lbl_DIN7.Location = New System.Drawing.Point(960, 762)
         Me.lbl_DIN7.Name = "lbl_DIN7"
-        Me.lbl_DIN7.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN7.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN7.Text = "DIN7"
         '
         'lbl_DIN8
         '
-        Me.lbl_DIN8.Location = New System.Drawing.Point(162, 724)
+        Me.lbl_DIN8.Location = New System.Drawing.Point(1080, 762)
         Me.lbl_DIN8.Name = "lbl_DIN8"
-        Me.lbl_DIN8.Size = New System.Drawing.Size(150, 20)
+        Me.lbl_DIN8.Size = New System.Drawing.Size(40, 20)
         Me.lbl_DIN8.Text = "DIN8"
         '
         'ComboBox_BaudRate
         '
-        Me.ComboBox_BaudRate.Location = New System.Drawing.Point(318, 724)
+        Me.ComboBox_BaudRate.Location = New System.Drawing.Point(424, 650)
         Me.ComboBox_BaudRate.Items.AddRange(New Object() {"9600", "19200", "38400"})
         Me.ComboBox_BaudRate.Name = "ComboBox_BaudRate"
         Me.ComboBox_BaudRate.Size = New System.Drawing.Size(100, 21)
         '
         'ComboBox_Com_Port
         '
-        Me.ComboBox_Com_Port.Location = New System.Drawing.Point(424, 724)
+        Me.ComboBox_Com_Port.Location = New System.Drawing.Point(160, 650)
         Me.ComboBox_Com_Port.Name = "ComboBox_Com_Port"
         Me.ComboBox_Com_Port.Size = New System.Drawing.Size(100, 21)
         '
         'lbl_ComConnection
         '
-        Me.lbl_ComConnection.Location = New System.Drawing.Point(530, 724)
+        Me.lbl_ComConnection.Location = New System.Drawing.Point(790, 650)
         Me.lbl_ComConnection.Name = "lbl_ComConnection"
         Me.lbl_ComConnection.Size = New System.Drawing.Size(150, 20)
         Me.lbl_ComConnection.Text = "ComConnection"
         '
         'lbl_BaudRate
         '
-        Me.lbl_BaudRate.Location = New System.Drawing.Point(686, 724)
+        Me.lbl_BaudRate.Location = New System.Drawing.Point(270, 650)
         Me.lbl_BaudRate.Name = "lbl_BaudRate"
         Me.lbl_BaudRate.Size = New System.Drawing.Size(150, 20)
         Me.lbl_BaudRate.Text = "BaudRate"
         '
         'lbl_reason_not_to_start
         '
-        Me.lbl_reason_not_to_start.Location = New System.Drawing.Point(842, 724)
+        Me.lbl_reason_not_to_start.Location = New System.Drawing.Point(440, 678)
         Me.lbl_reason_not_to_start.Name = "lbl_reason_not_to_start"
         Me.lbl_reason_not_to_start.Size = New System.Drawing.Size(150, 20)
         Me.lbl_reason_not_to_start.Text = "reason not to start"
         '
         'txt_IW_Reason_not_to_start
         '
-        Me.txt_IW_Reason_not_to_start.Location = New System.Drawing.Point(998, 724)
+        Me.txt_IW_Reason_not_to_start.Location = New System.Drawing.Point(594, 678)
         Me.txt_IW_Reason_not_to_start.Name = "txt_IW_Reason_not_to_start"
         Me.txt_IW_Reason_not_to_start.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Reason_not_to_start.Text = "0"
         '
         'txt_IW_Warning
         '
-        Me.txt_IW_Warning.Location = New System.Drawing.Point(1074, 724)
+        Me.txt_IW_Warning.Location = New System.Drawing.Point(668, 678)
         Me.txt_IW_Warning.Name = "txt_IW_Warning"
         Me.txt_IW_Warning.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Warning.Text = "0"
         '
         'txt_IW_Error
         '
-        Me.txt_IW_Error.Location = New System.Drawing.Point(1150, 724)
+        Me.txt_IW_Error.Location = New System.Drawing.Point(742, 678)
         Me.txt_IW_Error.Name = "txt_IW_Error"
         Me.txt_IW_Error.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Error.Text = "0"
         '
         'PB_Einschaltsperre
         '
-        Me.PB_Einschaltsperre.Location = New System.Drawing.Point(1226, 724)
+        Me.PB_Einschaltsperre.Location = New System.Drawing.Point(348, 676)
         Me.PB_Einschaltsperre.Name = "PB_Einschaltsperre"
         Me.PB_Einschaltsperre.Size = New System.Drawing.Size(24, 24)
         Me.PB_Einschaltsperre.BackColor = System.Drawing.Color.Red
         '
         'PB_Einschaltbereit
         '
-        Me.PB_Einschaltbereit.Location = New System.Drawing.Point(1256, 724)
+        Me.PB_Einschaltbereit.Location = New System.Drawing.Point(376, 676)
         Me.PB_Einschaltbereit.Name = "PB_Einschaltbereit"
         Me.PB_Einschaltbereit.Size = New System.Drawing.Size(24, 24)
         Me.PB_Einschaltbereit.BackColor = System.Drawing.Color.Green
@@ -5488,7 +5488,7 @@ Partial Class frm_WelletraTool
         '
         'PB_FU_laeuft
         '
-        Me.PB_FU_laeuft.Location = New System.Drawing.Point(1286, 724)
+        Me.PB_FU_laeuft.Location = New System.Drawing.Point(404, 676)
         Me.PB_FU_laeuft.Name = "PB_FU_laeuft"
         Me.PB_FU_laeuft.Size = New System.Drawing.Size(24, 24)
         Me.PB_FU_laeuft.BackColor = System.Drawing.Color.Green
@@ -5496,14 +5496,14 @@ Partial Class frm_WelletraTool
         '
         'txt_IW_Bus_Out_5
         '
-        Me.txt_IW_Bus_Out_5.Location = New System.Drawing.Point(6, 750)
+        Me.txt_IW_Bus_Out_5.Location = New System.Drawing.Point(846, 678)
         Me.txt_IW_Bus_Out_5.Name = "txt_IW_Bus_Out_5"
         Me.txt_IW_Bus_Out_5.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Bus_Out_5.Text = "0"
         '
         'tb_Jog_Position
         '
-        Me.tb_Jog_Position.Location = New System.Drawing.Point(82, 750)
+        Me.tb_Jog_Position.Location = New System.Drawing.Point(132, 879)
         Me.tb_Jog_Position.Name = "tb_Jog_Position"
         Me.tb_Jog_Position.Size = New System.Drawing.Size(70, 20)
         Me.tb_Jog_Position.Text = "0"
@@ -5511,7 +5511,7 @@ Partial Class frm_WelletraTool
         '
         'Nud_Jog_Position
         '
-        Me.Nud_Jog_Position.Location = New System.Drawing.Point(158, 750)
+        Me.Nud_Jog_Position.Location = New System.Drawing.Point(206, 879)
         Me.Nud_Jog_Position.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.Nud_Jog_Position.Minimum = New Decimal(New Integer() {1000000, 0, 0, -2147483648})
         Me.Nud_Jog_Position.Name = "Nud_Jog_Position"
@@ -5520,35 +5520,35 @@ Partial Class frm_WelletraTool
         '
         'lbl_PW_Motorstrom_DM
         '
-        Me.lbl_PW_Motorstrom_DM.Location = New System.Drawing.Point(244, 750)
+        Me.lbl_PW_Motorstrom_DM.Location = New System.Drawing.Point(236, 734)
         Me.lbl_PW_Motorstrom_DM.Name = "lbl_PW_Motorstrom_DM"
         Me.lbl_PW_Motorstrom_DM.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Motorstrom_DM.Text = "PW Motorstrom DM"
         '
         'lbl_PW_Motorstrom
         '
-        Me.lbl_PW_Motorstrom.Location = New System.Drawing.Point(400, 750)
+        Me.lbl_PW_Motorstrom.Location = New System.Drawing.Point(6, 734)
         Me.lbl_PW_Motorstrom.Name = "lbl_PW_Motorstrom"
         Me.lbl_PW_Motorstrom.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Motorstrom.Text = "PW Motorstrom"
         '
         'lbl_PW_Drehzahl
         '
-        Me.lbl_PW_Drehzahl.Location = New System.Drawing.Point(556, 750)
+        Me.lbl_PW_Drehzahl.Location = New System.Drawing.Point(466, 706)
         Me.lbl_PW_Drehzahl.Name = "lbl_PW_Drehzahl"
         Me.lbl_PW_Drehzahl.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Drehzahl.Text = "PW Drehzahl"
         '
         'lbl_PW_Position
         '
-        Me.lbl_PW_Position.Location = New System.Drawing.Point(712, 750)
+        Me.lbl_PW_Position.Location = New System.Drawing.Point(6, 706)
         Me.lbl_PW_Position.Name = "lbl_PW_Position"
         Me.lbl_PW_Position.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Position.Text = "PW Position"
         '
         'pb_Connected
         '
-        Me.pb_Connected.Location = New System.Drawing.Point(868, 750)
+        Me.pb_Connected.Location = New System.Drawing.Point(944, 648)
         Me.pb_Connected.Name = "pb_Connected"
         Me.pb_Connected.Size = New System.Drawing.Size(24, 24)
         Me.pb_Connected.BackColor = System.Drawing.Color.Green
@@ -5556,21 +5556,21 @@ Partial Class frm_WelletraTool
         '
         'pb_Disconnected
         '
-        Me.pb_Disconnected.Location = New System.Drawing.Point(898, 750)
+        Me.pb_Disconnected.Location = New System.Drawing.Point(944, 648)
         Me.pb_Disconnected.Name = "pb_Disconnected"
         Me.pb_Disconnected.Size = New System.Drawing.Size(24, 24)
         Me.pb_Disconnected.BackColor = System.Drawing.Color.Red
         '
         'lbl_ActiveState
         '
-        Me.lbl_ActiveState.Location = New System.Drawing.Point(928, 750)
+        Me.lbl_ActiveState.Location = New System.Drawing.Point(194, 678)
         Me.lbl_ActiveState.Name = "lbl_ActiveState"
         Me.lbl_ActiveState.Size = New System.Drawing.Size(150, 20)
         Me.lbl_ActiveState.Text = "ActiveState"
         '
         'pb_Errors
         '
-        Me.pb_Errors.Location = New System.Drawing.Point(1084, 750)
+        Me.pb_Errors.Location = New System.Drawing.Point(816, 676)
         Me.pb_Errors.Name = "pb_Errors"
         Me.pb_Errors.Size = New System.Drawing.Size(24, 24)
         Me.pb_Errors.BackColor = System.Drawing.Color.Red
@@ -5578,42 +5578,42 @@ Partial Class frm_WelletraTool
         '
         'txt_IW_Motorstrom_DM
         '
-        Me.txt_IW_Motorstrom_DM.Location = New System.Drawing.Point(1114, 750)
+        Me.txt_IW_Motorstrom_DM.Location = New System.Drawing.Point(390, 734)
         Me.txt_IW_Motorstrom_DM.Name = "txt_IW_Motorstrom_DM"
         Me.txt_IW_Motorstrom_DM.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Motorstrom_DM.Text = "0"
         '
         'txt_IW_Motorstrom
         '
-        Me.txt_IW_Motorstrom.Location = New System.Drawing.Point(1190, 750)
+        Me.txt_IW_Motorstrom.Location = New System.Drawing.Point(160, 734)
         Me.txt_IW_Motorstrom.Name = "txt_IW_Motorstrom"
         Me.txt_IW_Motorstrom.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Motorstrom.Text = "0"
         '
         'txt_IW_Drehzahl
         '
-        Me.txt_IW_Drehzahl.Location = New System.Drawing.Point(6, 776)
+        Me.txt_IW_Drehzahl.Location = New System.Drawing.Point(620, 706)
         Me.txt_IW_Drehzahl.Name = "txt_IW_Drehzahl"
         Me.txt_IW_Drehzahl.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Drehzahl.Text = "0"
         '
         'txt_IW_Position
         '
-        Me.txt_IW_Position.Location = New System.Drawing.Point(82, 776)
+        Me.txt_IW_Position.Location = New System.Drawing.Point(160, 706)
         Me.txt_IW_Position.Name = "txt_IW_Position"
         Me.txt_IW_Position.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Position.Text = "0"
         '
         'lbl_Data_Transfer_State
         '
-        Me.lbl_Data_Transfer_State.Location = New System.Drawing.Point(158, 776)
+        Me.lbl_Data_Transfer_State.Location = New System.Drawing.Point(6, 678)
         Me.lbl_Data_Transfer_State.Name = "lbl_Data_Transfer_State"
         Me.lbl_Data_Transfer_State.Size = New System.Drawing.Size(150, 20)
         Me.lbl_Data_Transfer_State.Text = "Data Transfer State"
         '
         'pb_Data_Transfer_left_hand
         '
-        Me.pb_Data_Transfer_left_hand.Location = New System.Drawing.Point(314, 776)
+        Me.pb_Data_Transfer_left_hand.Location = New System.Drawing.Point(160, 676)
         Me.pb_Data_Transfer_left_hand.Name = "pb_Data_Transfer_left_hand"
         Me.pb_Data_Transfer_left_hand.Size = New System.Drawing.Size(24, 24)
         Me.pb_Data_Transfer_left_hand.BackColor = System.Drawing.Color.Silver
@@ -5621,7 +5621,7 @@ Partial Class frm_WelletraTool
         '
         'pb_Data_Transfer_right_hand
         '
-        Me.pb_Data_Transfer_right_hand.Location = New System.Drawing.Point(344, 776)
+        Me.pb_Data_Transfer_right_hand.Location = New System.Drawing.Point(160, 676)
         Me.pb_Data_Transfer_right_hand.Name = "pb_Data_Transfer_right_hand"
         Me.pb_Data_Transfer_right_hand.Size = New System.Drawing.Size(24, 24)
         Me.pb_Data_Transfer_right_hand.BackColor = System.Drawing.Color.Silver
@@ -5629,21 +5629,21 @@ Partial Class frm_WelletraTool
         '
         'txt_SP_Position
         '
-        Me.txt_SP_Position.Location = New System.Drawing.Point(374, 776)
+        Me.txt_SP_Position.Location = New System.Drawing.Point(390, 706)
         Me.txt_SP_Position.Name = "txt_SP_Position"
         Me.txt_SP_Position.Size = New System.Drawing.Size(70, 20)
         Me.txt_SP_Position.Text = "0"
         '
         'lbl_SP_PW_Position
         '
-        Me.lbl_SP_PW_Position.Location = New System.Drawing.Point(450, 776)
+        Me.lbl_SP_PW_Position.Location = New System.Drawing.Point(236, 706)
         Me.lbl_SP_PW_Position.Name = "lbl_SP_PW_Position"
         Me.lbl_SP_PW_Position.Size = New System.Drawing.Size(150, 20)
         Me.lbl_SP_PW_Position.Text = "SP PW Position"
         '
         'sbSpeed
         '
-        Me.sbSpeed.Location = New System.Drawing.Point(6, 802)
+        Me.sbSpeed.Location = New System.Drawing.Point(370, 822)
         Me.sbSpeed.Name = "sbSpeed"
         Me.sbSpeed.Size = New System.Drawing.Size(200, 45)
         Me.sbSpeed.Maximum = 16347
@@ -5651,7 +5651,7 @@ Partial Class frm_WelletraTool
         '
         'tb_speed_fast
         '
-        Me.tb_speed_fast.Location = New System.Drawing.Point(6, 853)
+        Me.tb_speed_fast.Location = New System.Drawing.Point(258, 823)
         Me.tb_speed_fast.Name = "tb_speed_fast"
         Me.tb_speed_fast.Size = New System.Drawing.Size(70, 20)
         Me.tb_speed_fast.Text = "50"
@@ -5659,7 +5659,7 @@ Partial Class frm_WelletraTool
         '
         'tb_speed_slow
         '
-        Me.tb_speed_slow.Location = New System.Drawing.Point(82, 853)
+        Me.tb_speed_slow.Location = New System.Drawing.Point(258, 851)
         Me.tb_speed_slow.Name = "tb_speed_slow"
         Me.tb_speed_slow.Size = New System.Drawing.Size(70, 20)
         Me.tb_speed_slow.Text = "10"
@@ -5667,35 +5667,35 @@ Partial Class frm_WelletraTool
         '
         'lb_Hz2
         '
-        Me.lb_Hz2.Location = New System.Drawing.Point(158, 853)
+        Me.lb_Hz2.Location = New System.Drawing.Point(332, 851)
         Me.lb_Hz2.Name = "lb_Hz2"
-        Me.lb_Hz2.Size = New System.Drawing.Size(150, 20)
-        Me.lb_Hz2.Text = "Hz2"
+        Me.lb_Hz2.Size = New System.Drawing.Size(30, 20)
+        Me.lb_Hz2.Text = "Hz"
         '
         'lb_Hertz1
         '
-        Me.lb_Hertz1.Location = New System.Drawing.Point(314, 853)
+        Me.lb_Hertz1.Location = New System.Drawing.Point(332, 823)
         Me.lb_Hertz1.Name = "lb_Hertz1"
-        Me.lb_Hertz1.Size = New System.Drawing.Size(150, 20)
-        Me.lb_Hertz1.Text = "Hertz1"
+        Me.lb_Hertz1.Size = New System.Drawing.Size(30, 20)
+        Me.lb_Hertz1.Text = "Hz"
         '
         'lbl_PW_Geschwindikeit
         '
-        Me.lbl_PW_Geschwindikeit.Location = New System.Drawing.Point(470, 853)
+        Me.lbl_PW_Geschwindikeit.Location = New System.Drawing.Point(696, 706)
         Me.lbl_PW_Geschwindikeit.Name = "lbl_PW_Geschwindikeit"
         Me.lbl_PW_Geschwindikeit.Size = New System.Drawing.Size(150, 20)
         Me.lbl_PW_Geschwindikeit.Text = "PW Geschwindikeit"
         '
         'txt_IW_Geschwindigkeit
         '
-        Me.txt_IW_Geschwindigkeit.Location = New System.Drawing.Point(626, 853)
+        Me.txt_IW_Geschwindigkeit.Location = New System.Drawing.Point(850, 706)
         Me.txt_IW_Geschwindigkeit.Name = "txt_IW_Geschwindigkeit"
         Me.txt_IW_Geschwindigkeit.Size = New System.Drawing.Size(70, 20)
         Me.txt_IW_Geschwindigkeit.Text = "0"
         '
         'cbt_Serial_Disconnect
         '
-        Me.cbt_Serial_Disconnect.Location = New System.Drawing.Point(702, 853)
+        Me.cbt_Serial_Disconnect.Location = New System.Drawing.Point(660, 649)
         Me.cbt_Serial_Disconnect.Name = "cbt_Serial_Disconnect"
         Me.cbt_Serial_Disconnect.Size = New System.Drawing.Size(120, 23)
         Me.cbt_Serial_Disconnect.Text = "Serial Disconnect"
@@ -5703,14 +5703,14 @@ Partial Class frm_WelletraTool
         '
         'cbt_Serial_Connect
         '
-        Me.cbt_Serial_Connect.Location = New System.Drawing.Point(828, 853)
+        Me.cbt_Serial_Connect.Location = New System.Drawing.Point(534, 649)
         Me.cbt_Serial_Connect.Name = "cbt_Serial_Connect"
         Me.cbt_Serial_Connect.Size = New System.Drawing.Size(120, 23)
         Me.cbt_Serial_Connect.Text = "Serial Connect"
         '
         'btnJogLeft
         '
-        Me.btnJogLeft.Location = New System.Drawing.Point(954, 853)
+        Me.btnJogLeft.Location = New System.Drawing.Point(6, 822)
         Me.btnJogLeft.Name = "btnJogLeft"
         Me.btnJogLeft.Size = New System.Drawing.Size(120, 23)
         Me.btnJogLeft.Text = "JogLeft"
@@ -5718,7 +5718,7 @@ Partial Class frm_WelletraTool
         '
         'btnJogRight
         '
-        Me.btnJogRight.Location = New System.Drawing.Point(1080, 853)
+        Me.btnJogRight.Location = New System.Drawing.Point(132, 822)
         Me.btnJogRight.Name = "btnJogRight"
         Me.btnJogRight.Size = New System.Drawing.Size(120, 23)
         Me.btnJogRight.Text = "JogRight"
@@ -5726,7 +5726,7 @@ Partial Class frm_WelletraTool
         '
         'bt_jog
         '
-        Me.bt_jog.Location = New System.Drawing.Point(1206, 853)
+        Me.bt_jog.Location = New System.Drawing.Point(6, 878)
         Me.bt_jog.Name = "bt_jog"
         Me.bt_jog.Size = New System.Drawing.Size(120, 23)
         Me.bt_jog.Text = "jog"
@@ -5734,7 +5734,7 @@ Partial Class frm_WelletraTool
         '
         'btnJogLeft_slow
         '
-        Me.btnJogLeft_slow.Location = New System.Drawing.Point(6, 879)
+        Me.btnJogLeft_slow.Location = New System.Drawing.Point(6, 850)
         Me.btnJogLeft_slow.Name = "btnJogLeft_slow"
         Me.btnJogLeft_slow.Size = New System.Drawing.Size(120, 23)
         Me.btnJogLeft_slow.Text = "JogLeft slow"
@@ -5742,7 +5742,7 @@ Partial Class frm_WelletraTool
         '
         'btnJogRight_slow
         '
-        Me.btnJogRight_slow.Location = New System.Drawing.Point(132, 879)
+        Me.btnJogRight_slow.Location = New System.Drawing.Point(132, 850)
         Me.btnJogRight_slow.Name = "btnJogRight_slow"
         Me.btnJogRight_slow.Size = New System.Drawing.Size(120, 23)
         Me.btnJogRight_slow.Text = "JogRight slow"
