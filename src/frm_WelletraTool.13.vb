@@ -99,8 +99,7 @@ Partial Public Class frm_WelletraTool
         Else
             Exit Sub
         End If
-        ' Valid for ten minutes of refresh ticks at the normal interval.
-        password_reset_value = 600000 / NormalInterval
+        ' Valid for the password_reset_value ticks that Load set, counted from now.
         password_reset_counter = 0
     End Sub
 
