@@ -82,6 +82,8 @@ Partial Public Class frm_WelletraTool
                 tab_Welletra_Settings_activ = False
             End If
         End If
+        ' A read-value box that is empty or not a number fails only its own comparison.
+        On Error Resume Next
         ' Tab Power Motor
         If CType(nud_PME_Pos_Eingefahren.Value, Double) <> CType(txt_IW_PME_Pos_Eingefahren.Text, Double) Then
             nud_PME_Pos_Eingefahren.BackColor = System.Drawing.Color.Yellow

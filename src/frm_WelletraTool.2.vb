@@ -83,9 +83,9 @@ Partial Public Class frm_WelletraTool
     Private Sub cbt_Serial_Disconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Serial_Disconnect.Click
         'falls Serial-Port noch offen ist, wird er geschlossen etc
 
-        On Error GoTo ende
-        ' Any error jumps to ende and ends silently. Controls already changed keep their new
-        ' state.
+        ' An error in one step does not stop the others, so the port is closed and the window
+        ' shows the disconnected state even then.
+        On Error Resume Next
         If sp_ComConnection.IsOpen Then
             ' The timer is stopped first so no refresh tick uses the port while it is being
             ' closed.
@@ -126,7 +126,9 @@ ende:
     End Sub
     'ReadParameterDW
     'liest Parameter von PC aus FC ein
-    Private Sub ReadParameterDW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal Divisor As Integer, ByRef Parameterwert As Double)
+    ' Parameterwert is an Object, so a text box that is empty or holds no number is passed in
+    ' unconverted and still gets the value read.
+    Private Sub ReadParameterDW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal Divisor As Integer, ByRef Parameterwert As Object)
 
         Dim i, j As Integer
         Dim Antwort(100) As Byte
@@ -272,8 +274,8 @@ ende:
     'schreibt 4 byte Parameter von  PC in den FC
     Private Sub WriteParameterDW(ByVal Adresse As Integer, ByVal Subadresse As Integer, ByVal SW_1W As String, ByVal SW_2W As String, ByVal SW_3W As String, ByVal SW_4W As String)
 
-        ' Sends a 16-byte frame with four value bytes, retrying until a matching reply arrives or the
-        ' port is closed.
+        ' Sends a 16-byte frame with four value bytes, retrying until a matching reply arrives, the
+        ' port is closed or data transfer is disabled.
         Dim i, j As Integer
         Dim Antwort(100) As Byte
         Dim Prüfsumme As Integer
@@ -344,7 +346,7 @@ ende:
 
             L17 = L2 Xor L3 Xor L4 Xor L5 Xor L6 Xor L7 Xor L8 Xor L9 Xor L10 Xor L11 Xor L12 Xor L13 Xor L14 Xor L15 Xor L16
 
-            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(15) = Prüfsumme) And sp_ComConnection.IsOpen = True
+            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(15) = Prüfsumme) And sp_ComConnection.IsOpen = True And data_transfer_disabeled = False
                 For j = 0 To 10
                     i = i + 1
                     i = i + 25
@@ -445,7 +447,7 @@ ende:
 
             L15 = L2 Xor L3 Xor L4 Xor L5 Xor L6 Xor L7 Xor L8 Xor L9 Xor L10 Xor L11 Xor L12 Xor L13 Xor L14
 
-            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(13) = Prüfsumme) And sp_ComConnection.IsOpen = True
+            Do While Not (Antwort(0) = L2 And Antwort(1) = L3 And Antwort(2) = L4 And Antwort(4) = L6 And Antwort(5) = L7 And Antwort(6) = L8 And Antwort(13) = Prüfsumme) And sp_ComConnection.IsOpen = True And data_transfer_disabeled = False
                 For j = 0 To 10
                     i = i + 1
                     i = i + 25
@@ -506,6 +508,7 @@ ende:
     Private Sub JoggingButton_MouseDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         btnJogLeft.MouseDown, btnJogRight.MouseDown, btnJogLeft_slow.MouseDown, btnJogRight_slow.MouseDown
         Dim button As Button = DirectCast(sender, Button)
+        On Error GoTo ende
         Call PrepareToJog()
         ' Bits are set only when jog_mode_looked is still False after PrepareToJog has run.
         If jog_mode_looked = False Then
@@ -522,12 +525,13 @@ ende:
                 'set bits only for jog by mause using the set speed slow fast
                 If (button Is btnJogLeft_slow) Or (button Is btnJogRight_slow) Then
                     ' The speed is scaled against the maximum frequency. For example, slow 10 with
-                    ' maximum 50 gives 0.2 * 16348 - 1 = 3268.6, stored as 3269. An empty maximum
-                    ' text throws, and "0" gives a value too large for the Integer.
-                    sbSpeed.Value = (((tb_speed_slow.Text / txt_IW_ParA_max_Frequenz.Text) * 16348) - 1)
+                    ' maximum 50 gives 0.2 * 16384 - 1 = 3275.8, stored as 3276. An empty maximum
+                    ' text throws, and "0" gives a value too large for the Integer; the jog then
+                    ' does not start.
+                    sbSpeed.Value = (((tb_speed_slow.Text / txt_IW_ParA_max_Frequenz.Text) * 16384) - 1)
                 End If
                 If (button Is btnJogLeft) Or (button Is btnJogRight) Then
-                    sbSpeed.Value = (((tb_speed_fast.Text / txt_IW_ParA_max_Frequenz.Text) * 16348) - 1)
+                    sbSpeed.Value = (((tb_speed_fast.Text / txt_IW_ParA_max_Frequenz.Text) * 16384) - 1)
                 End If
                 ' This block sets the final direction bits and replaces those set above. Right
                 ' ends with both Bit8 and Bit9 True.
@@ -547,6 +551,8 @@ ende:
             End With
 
         End If
+        Exit Sub
+ende:
     End Sub
 
     Private Sub JoggingButton_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
@@ -566,12 +572,13 @@ ende:
     End Sub
     Private Sub JoggingButton_Preset_Position_MouseDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_jog.MouseDown
         Dim button As Button = DirectCast(sender, Button)
+        On Error GoTo ende
         Call PrepareToJogToPresetPos()
         If jog_mode_looked = False Then
             jog_mode_active = True
             ' Preset moves always use the slow speed and the same direction bits as left jogging.
             ' bt_jog.MouseUp is handled by JoggingButton_MouseUp.
-            sbSpeed.Value = (((tb_speed_slow.Text / txt_IW_ParA_max_Frequenz.Text) * 16348) - 1)
+            sbSpeed.Value = (((tb_speed_slow.Text / txt_IW_ParA_max_Frequenz.Text) * 16384) - 1)
             With ControlWord
                 'poll control word
                 .Bit8 = True 'switch left forward,off backward
@@ -584,6 +591,8 @@ ende:
                 .Bit10 = True
             End With
         End If
+        Exit Sub
+ende:
     End Sub
 
 #End Region

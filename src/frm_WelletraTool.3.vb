@@ -12,8 +12,8 @@ Partial Public Class frm_WelletraTool
         Dim cylinder_position As Point
 
         ' Any runtime error, such as converting an empty or non-numeric box to a number or an
-        ' out-of-range list index, jumps to Schluss and ends this tick. If that happens before the
-        ' timer is re-enabled further down, the timer stays off.
+        ' out-of-range list index, jumps to Schluss and ends this tick. Schluss switches the timer
+        ' back on while the port is open, so the next tick still comes.
         On Error GoTo Schluss
 
         ' The counter advances once per tick. After more than password_reset_value ticks the
@@ -28,8 +28,8 @@ Partial Public Class frm_WelletraTool
         End If
 
         ' Keeps the timer from starting another tick inside this one while the reads run, for
-        ' example while a MsgBox below is pumping messages. It is switched back on only after the
-        ' position drawing.
+        ' example while a MsgBox below is pumping messages. It is switched back on after the
+        ' position drawing, or at Schluss.
         tim_RefreshValues.Enabled = False
 
 
@@ -1056,7 +1056,7 @@ Partial Public Class frm_WelletraTool
         ' Clears both latches when either the wider range is checked, the position lies strictly
         ' between the saved limits and a latch is set, or the wider range is unchecked and no
         ' 147/148 fault is shown in any of the compared text forms.
-        If CB_Bigger_Range.Checked = True And txt_IW_Position.Text > Save_txt_IW_Para_min_pos And txt_IW_Position.Text < Save_txt_IW_Para_max_pos And (Out_Of_Pos_High = 1 Or Out_Of_Pos_Low = 1) Or CB_Bigger_Range.Checked = False And txt_IW_Stoerung_aktuell.Text <> "147" And txt_IW_Stoerung_aktuell.Text <> "14,7" And txt_IW_Stoerung_aktuell.Text <> "148" And txt_IW_Stoerung_aktuell.Text <> "14,8" Then
+        If CB_Bigger_Range.Checked = True And txt_IW_Position.Text > Save_txt_IW_Para_min_pos And txt_IW_Position.Text < Save_txt_IW_Para_max_pos And (Out_Of_Pos_High = 1 Or Out_Of_Pos_Low = 1) Or CB_Bigger_Range.Checked = False And txt_IW_Stoerung_aktuell.Text <> "147" And txt_IW_Stoerung_aktuell.Text <> "14,7" And txt_IW_Stoerung_aktuell.Text <> "14.7" And txt_IW_Stoerung_aktuell.Text <> "148" And txt_IW_Stoerung_aktuell.Text <> "14,8" And txt_IW_Stoerung_aktuell.Text <> "14.8" Then
             CB_Bigger_Range.Checked = False
             CB_Bigger_Range.Visible = False
             Out_Of_Pos_High = False
@@ -1343,7 +1343,7 @@ Partial Public Class frm_WelletraTool
         ' Keeps the normal path from running into the error label.
         Exit Sub
 Schluss:
-
+        If sp_ComConnection.IsOpen Then tim_RefreshValues.Enabled = True
     End Sub
 
 End Class

@@ -198,7 +198,7 @@ failed:
     End Sub
 
     Private Sub cbt_CustSett_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustSett_Send.Click
-        ' Any error ends the sub at once with no message, for example a read-value box that CDbl
+        ' Any error ends the sub at once with a message, for example a read-value box that CDbl
         ' cannot parse. Writes already sent stay on the drive, and the remaining ones are not
         ' sent.
         On Error GoTo failed
@@ -338,13 +338,14 @@ failed:
         WriteParameterDW(615, 0, So, Lo, Ho, Ho_neu)
         Exit Sub
 failed:
+        MsgBox("Error while sending the settings. Not all values have been sent." & vbNewLine & Err.Description)
     End Sub
 
     Private Sub cbt_CustSett_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustSett_Cancel.Click
         ' Each Value assignment converts the read text to Decimal and raises ValueChanged, which
         ' recolours the box. Text that does not convert, or that lies outside the control's
-        ' Minimum and Maximum, throws and stops the restore for all later fields.
-        On Error GoTo failed
+        ' Minimum and Maximum, throws and leaves only that field unrestored.
+        On Error Resume Next
         nud_PME_Pos_Eingefahren.BackColor = Color.White
         nud_PME_Pos_Eingefahren.Value = txt_IW_PME_Pos_Eingefahren.Text
         nud_PME_Pos_Ausgefahren.BackColor = Color.White

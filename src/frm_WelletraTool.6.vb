@@ -5,9 +5,9 @@ Partial Public Class frm_WelletraTool
 
     Private Sub cbt_CustAdvSett_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Send.Click
 
-        ' The handler label is empty, so any failing step ends the routine silently. A read-value
-        ' box that is not a number is enough to trigger this. Parameters already written stay
-        ' written, and the ones after the failure are not sent.
+        ' Any failing step ends the routine with a message. A read-value box that is not a number
+        ' is enough to trigger this. Parameters already written stay written, and the ones after
+        ' the failure are not sent.
         On Error GoTo error_handler
 
         ' Each Convert call fills these four strings and every write below reuses them, so each
@@ -87,7 +87,7 @@ Partial Public Class frm_WelletraTool
         Exit Sub
 
 error_handler:
-
+        MsgBox("Error while sending the settings. Not all values have been sent." & vbNewLine & Err.Description)
 
     End Sub
 
@@ -118,7 +118,7 @@ error_handler:
 
         Exit Sub
 error_handler:
-
+        MsgBox("Error while sending the parameter." & vbNewLine & Err.Description)
 
     End Sub
 
@@ -144,15 +144,14 @@ error_handler:
 
         Exit Sub
 error_handler:
-
+        MsgBox("Error while sending the parameter." & vbNewLine & Err.Description)
     End Sub
 
     Private Sub cbt_CustAdvSett_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_CustAdvSett_Cancel.Click
 
         ' Each Value assignment throws when the read text is not a number or lies outside the
-        ' control's Minimum to Maximum. The empty handler then leaves the remaining fields
-        ' unrestored.
-        On Error GoTo error_handler
+        ' control's Minimum to Maximum. Only that field then stays unrestored.
+        On Error Resume Next
 
         nud_PME_Range_Aout.BackColor = Color.White
         nud_PME_Range_Aout.Value = CType(txt_IW_PME_Range_Aout.Text, Decimal)

@@ -10,8 +10,8 @@ Partial Public Class frm_WelletraTool
     ''' </summary>
     Private Sub cbt_BusPara_Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_BusPara_Send.Click
 
-        ' Any error jumps to a plain Exit Sub. The remaining writes are skipped without a message,
-        ' and writes already sent stay in the controller. The box whose write failed keeps its
+        ' Any error jumps to a message and Exit Sub. The remaining writes are skipped, and writes
+        ' already sent stay in the controller. The box whose write failed keeps its
         ' current colour, because each colour reset comes after its write.
         On Error GoTo Fehler_cbt_BusPara_Send_Click
 
@@ -129,6 +129,7 @@ Partial Public Class frm_WelletraTool
         Exit Sub
         '-------------------------
 Fehler_cbt_BusPara_Send_Click:
+        MsgBox("Error while sending the settings. Not all values have been sent." & vbNewLine & Err.Description)
         Exit Sub
 
     End Sub
@@ -172,9 +173,8 @@ Fehler_cbt_BusPara_Send_Click:
 
         ' The range 5376 to 5631 is 0x1500 to 0x15FF, so any status whose high byte is 0x15
         ' counts. Val returns 0 for text that does not start with a number; that falls outside the
-        ' range and hides the fields. Unlike the checkbox handler, this check ignores Type_of_FC
-        ' and cb_PROFINET and leaves cbt_IP_Set as it is.
-        If Val(tb_Systembus_Status.Text) >= 5376 And Val(tb_Systembus_Status.Text) <= 5631 Then
+        ' range and hides the fields. The check is the one of the checkbox handler below.
+        If (Type_of_FC = 5 And Val(tb_Systembus_Status.Text) >= 5376 And Val(tb_Systembus_Status.Text) <= 5631) Or (Type_of_FC = 2 And cb_PROFINET.Checked = True) Then
 
             Lb_IP_Adress_ACT.Visible = cb_Advanced_Bus_Info.Checked
             tb_IP_1.Visible = cb_Advanced_Bus_Info.Checked
@@ -195,6 +195,7 @@ Fehler_cbt_BusPara_Send_Click:
             tb_Sub_Net_Set_2.Visible = cb_Advanced_Bus_Info.Checked
             tb_Sub_Net_Set_3.Visible = cb_Advanced_Bus_Info.Checked
             tb_Sub_Net_Set_4.Visible = cb_Advanced_Bus_Info.Checked
+            cbt_IP_Set.Visible = cb_Advanced_Bus_Info.Checked
         Else
             Lb_IP_Adress_ACT.Visible = False
             tb_IP_1.Visible = False
@@ -215,6 +216,7 @@ Fehler_cbt_BusPara_Send_Click:
             tb_Sub_Net_Set_2.Visible = False
             tb_Sub_Net_Set_3.Visible = False
             tb_Sub_Net_Set_4.Visible = False
+            cbt_IP_Set.Visible = False
         End If
 
 

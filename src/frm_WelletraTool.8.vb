@@ -412,7 +412,9 @@ ende:
 
         'Send before, after click Input
         Transfer_Version_Optionpackets()
+        Exit Sub
 ende:
+        MsgBox("Error while sending the settings. Not all values have been sent." & vbNewLine & Err.Description)
     End Sub
 
     '#READ The Selected Option and set Check Box

@@ -6,13 +6,13 @@ Partial Public Class frm_WelletraTool
 
     ''' <summary>
     ''' Restores every input to its last read value with a white background. Any failing assignment,
-    ''' such as non-numeric text or a value outside a control's Minimum and Maximum, jumps to L0 and
-    ''' leaves all later controls with their old colour and value.
+    ''' such as non-numeric text or a value outside a control's Minimum and Maximum, leaves only that
+    ''' control with its old value.
     ''' </summary>
     Private Sub cbt_WelletraSett_Cancel_Click(sender As System.Object, e As EventArgs) Handles cbt_WelletraSett_Cancel.Click
 
         'nuupdown formatierung
-        On Error GoTo L0
+        On Error Resume Next
 
         nud_ParA_min_Pos.BackColor = System.Drawing.Color.White
         nud_ParA_min_Pos.Value = txt_IW_ParA_min_Pos.Text
@@ -226,7 +226,7 @@ L0:
 
     End Sub
 
-    Private Sub cbt_Reset_Encoder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Reset_Encoder.MouseClick, cbt_Reset_Encoder_Customer.MouseClick, cbt_Reset_Encoder_Customer.Click
+    Private Sub cbt_Reset_Encoder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbt_Reset_Encoder.MouseClick, cbt_Reset_Encoder_Customer.Click
         ' Starts as allowed, so with the port closed the reset runs without checking the status
         ' word.
         Reset_encoder_enable = True

@@ -5646,7 +5646,7 @@ Partial Class frm_WelletraTool
         Me.sbSpeed.Location = New System.Drawing.Point(370, 822)
         Me.sbSpeed.Name = "sbSpeed"
         Me.sbSpeed.Size = New System.Drawing.Size(200, 45)
-        Me.sbSpeed.Maximum = 16347
+        Me.sbSpeed.Maximum = 16383
         Me.sbSpeed.Minimum = -1
         '
         'tb_speed_fast

@@ -26,6 +26,24 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Sub A_Refresh_Refills_An_Emptied_Box_And_Keeps_Running_After_A_Failing_Tick()
+        Using line As New DriveLine()
+            Dim form = Harness.Connected(line)
+            Try
+                form.tab_Main.SelectedIndex = 1
+                form.txt_IW_PME_max_Frequenz.Text = ""
+                Harness.Tick(form)
+                Assert.Equal("50", form.txt_IW_PME_max_Frequenz.Text)
+                form.txt_IW_ParA_M_Nennfrequenz.Text = ""
+                Harness.Tick(form)
+                Assert.True(form.tim_RefreshValues.Enabled)
+            Finally
+                form.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Sub A_Port_That_Cannot_Be_Opened_Gives_The_Message_And_Leaves_The_Window_Usable()
         Dim form = Harness.Start()
         Try

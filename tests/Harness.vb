@@ -32,6 +32,14 @@ Module Harness
             New Object() {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
     End Sub
 
+    ' A left mouse click as the window system delivers it: button down and up at one point.
+    Sub MouseClick(ByVal control As Control)
+        Dim wndProc As MethodInfo = control.GetType().GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each code As Integer In {&H201, &H202}
+            wndProc.Invoke(control, New Object() {Message.Create(control.Handle, code, New IntPtr(If(code = &H201, 1, 0)), New IntPtr((5 << 16) Or 5))})
+        Next
+    End Sub
+
     ' One refresh tick of the real timer handler.
     Sub Tick(ByVal form As TordaRio.frm_WelletraTool)
         CallPrivate(form, "tim_RefreshValues_Tick", form, EventArgs.Empty)

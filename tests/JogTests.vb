@@ -21,9 +21,15 @@ Public Class JogTests
                 Harness.Raise(form.btnJogRight, "OnMouseDown")
                 Assert.True(Harness.Member(form, "jog_mode_active"))
                 Harness.Tick(form)
-                Assert.Contains("control word 077F setpoint 16347", line.Log)
+                Assert.Contains("control word 077F setpoint 16383", line.Log)
                 Harness.Raise(form.btnJogRight, "OnMouseUp")
                 Assert.EndsWith("control word 047E setpoint 0", line.Log.Trim())
+                ' Without a maximum frequency no speed can be set, and no jog starts.
+                form.txt_IW_ParA_max_Frequenz.Text = ""
+                Dim seen As Integer = line.Log.Length
+                Harness.Raise(form.btnJogRight, "OnMouseDown")
+                Harness.Tick(form)
+                Assert.DoesNotContain("077F", line.Log.Substring(seen))
             Finally
                 form.Close()
             End Try
@@ -65,6 +71,8 @@ Public Class JogTests
                 Harness.AnswerMessages(Sub() form.cbt_Reset_Encoder_Customer.PerformClick())
                 Assert.Contains("write 601/0 = 12000", line.Log)
                 Assert.Equal("12", form.txt_IW_Position.Text)
+                ' A mouse click resets once.
+                Assert.Single(Harness.AnswerMessages(Sub() Harness.MouseClick(form.cbt_Reset_Encoder_Customer)))
             Finally
                 form.Close()
             End Try

@@ -45,6 +45,11 @@ Public Class PageTests
                 Assert.Equal("10000", LastWrite(line, "613/0"))
                 Assert.Equal("10000", LastWrite(line, "613/6"))
                 Assert.Equal("150000", LastWrite(line, "613/3"))
+                ' An empty read box leaves the pages usable, and a send that stops at it says so.
+                form.txt_IW_PME_max_Frequenz.Text = ""
+                form.tab_Main.SelectedIndex = 0
+                form.tab_Main.SelectedIndex = 1
+                Assert.Contains("Not all values have been sent", Harness.AnswerMessages(Sub() form.cbt_CustSett_Send.PerformClick()).Single())
             Finally
                 form.Close()
             End Try
@@ -95,6 +100,13 @@ Public Class PageTests
                 Assert.Equal("-450", LastWrite(line, "105/0"))
                 form.nud_PME_Parameter_Faktor.Value = 7
                 Assert.Equal(1D, form.nud_PME_Parameter_Faktor.Value)
+                ' Read values that are not numbers stop each send with a message.
+                form.txt_IW_Parameter_Wert.Text = ""
+                Assert.Contains("Error while sending the parameter.", Harness.AnswerMessages(Sub() form.cbt_CustAdvSett_Send_Special_Parameter_DW.PerformClick()).Single())
+                form.txt_IW_Parameter_Wert.Text = ""
+                Assert.Contains("Error while sending the parameter.", Harness.AnswerMessages(Sub() form.cbt_CustAdvSett_Send_Special_Parameter_W.PerformClick()).Single())
+                form.txt_IW_PME_Pfaktor.Text = ""
+                Assert.Contains("Not all values have been sent", Harness.AnswerMessages(Sub() form.cbt_CustAdvSett_Send.PerformClick()).Single())
             Finally
                 form.Close()
             End Try
@@ -131,6 +143,8 @@ Public Class PageTests
                 form.tb_ip_set_1.Text = "192" : form.tb_ip_set_2.Text = "168" : form.tb_ip_set_3.Text = "1" : form.tb_ip_set_4.Text = "20"
                 Harness.CallPrivate(form, "cbt_IP_Set_Click", form, EventArgs.Empty)
                 Assert.Equal({"192", "168", "1", "20"}, {"160/0", "160/1", "160/2", "160/3"}.Select(Function(p) LastWrite(line, p)).ToArray())
+                form.nud_ParA_SpeicherMode_BP.Value = 40000
+                Assert.Contains("Not all values have been sent", Harness.AnswerMessages(Sub() form.cbt_BusPara_Send.PerformClick()).Single())
             Finally
                 form.Close()
             End Try
@@ -198,6 +212,9 @@ Public Class PageTests
                 Harness.Tick(form)
                 Assert.Equal("4", form.cbo_ParA_Motor_Polzahl.Text)
                 Assert.Equal("10", form.txt_IW_PME_max_Speed.Text)
+                form.tab_Main.SelectedIndex = 5
+                form.txt_IW_ParA_min_Pos.Text = ""
+                Assert.Contains("Not all values have been sent", Harness.AnswerMessages(Sub() form.cbt_WelletraSett_Send.PerformClick()).Single())
             Finally
                 form.Close()
             End Try
