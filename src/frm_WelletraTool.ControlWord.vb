@@ -437,7 +437,7 @@ Partial Public Class frm_WelletraTool
             Return Me
         End Function
         Public Function HighByte() As Byte
-            Dim zz As BitArray
+            Dim bits As BitArray
             Dim input_array(7) As Boolean
             input_array(0) = Me.Bit0
             input_array(1) = Me.Bit1
@@ -449,11 +449,11 @@ Partial Public Class frm_WelletraTool
             input_array(7) = Me.Bit7
             ' BitArray puts element 0 in the least significant bit, so Bit0 becomes bit 0 of the
             ' result. After New STW(True), Bit1 to Bit6 are set and this returns 126 (&H7E).
-            zz = New BitArray(input_array)
+            bits = New BitArray(input_array)
             ' Two bytes are allocated, but eight bits fill only byte_array(0), so byte_array(1)
             ' stays 0.
             Dim byte_array(1) As Byte
-            zz.CopyTo(byte_array, 0)
+            bits.CopyTo(byte_array, 0)
             Return byte_array(0)
         End Function
         Public Function LowByte(ByVal value1 As Byte) As STW
@@ -471,7 +471,7 @@ Partial Public Class frm_WelletraTool
             Return Me
         End Function
         Public Function LowByte() As Byte
-            Dim zz As BitArray
+            Dim bits As BitArray
             Dim input_array(7) As Boolean
             input_array(0) = Me.Bit8
             input_array(1) = Me.Bit9
@@ -483,9 +483,9 @@ Partial Public Class frm_WelletraTool
             input_array(7) = Me.Bit15
             ' Bit8 lands in the least significant bit. After New STW(True) only Bit10 is set in
             ' this range, so this returns 4.
-            zz = New BitArray(input_array)
+            bits = New BitArray(input_array)
             Dim byte_array(1) As Byte
-            zz.CopyTo(byte_array, 0)
+            bits.CopyTo(byte_array, 0)
             Return byte_array(0)
         End Function
     End Class
