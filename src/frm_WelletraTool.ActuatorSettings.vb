@@ -160,7 +160,7 @@ ende:
         'sending all the nud_values to the bus
         'ParA_min_Pos compare the value befor sendong
         If nud_ParA_min_Pos.Value <> CDbl(txt_IW_ParA_min_Pos.Text) Then
-            Convert_Input_DW(CStr(nud_ParA_min_Pos.Text), 1000, wert1, wert2, wert3, wert4)
+            Convert_Input_DW(nud_ParA_min_Pos.Text, 1000, wert1, wert2, wert3, wert4)
             WriteParameterDW(616, 0, wert1, wert2, wert3, wert4)
             nud_ParA_min_Pos.BackColor = Color.White
         End If
@@ -169,7 +169,7 @@ ende:
         If nud_off_abs_min_pos.Value <> CDbl(txt_IW_ParA_min_Pos_Offset.Text) Then
             ' Position offsets go to 613 index 55 (minimum) and index 56 (maximum), both with
             ' factor 1000, like the positions in 616 and 615.
-            Convert_Input_DW(CStr(nud_off_abs_min_pos.Text), 1000, wert1, wert2, wert3, wert4)
+            Convert_Input_DW(nud_off_abs_min_pos.Text, 1000, wert1, wert2, wert3, wert4)
             WriteParameterDW(613, 55, wert1, wert2, wert3, wert4)
             nud_off_abs_min_pos.BackColor = Color.White
         End If
@@ -183,7 +183,7 @@ ende:
 
         'nud_off_abs_max_pos compare the value befor sendong
         If nud_off_abs_max_pos.Value <> CDbl(txt_IW_ParA_max_Pos_Offset.Text) Then
-            Convert_Input_DW(CStr(nud_off_abs_max_pos.Text), 1000, wert1, wert2, wert3, wert4)
+            Convert_Input_DW(nud_off_abs_max_pos.Text, 1000, wert1, wert2, wert3, wert4)
             WriteParameterDW(613, 56, wert1, wert2, wert3, wert4)
             nud_off_abs_max_pos.BackColor = Color.White
         End If
@@ -318,7 +318,7 @@ ende:
         'Ratio_G_Untersetzung
         'nud_ParA_G_Untersetzung compare the value befor sendong
         If nud_ParA_G_Untersetzung.Value <> CDbl(txt_IW_ParA_G_Untersetzung.Text) Then
-            Convert_Input_W(CStr(nud_ParA_G_Untersetzung.Text), 1, wert1, wert2)
+            Convert_Input_W(nud_ParA_G_Untersetzung.Text, 1, wert1, wert2)
             WriteParameterW(608, 2, wert1, wert2)
             nud_ParA_G_Untersetzung.BackColor = Color.White
         End If
@@ -337,7 +337,7 @@ ende:
         'Ratio_Geber_Motor_Untersetzung
         'nud_ParA_Geber_Motor_Untersetzung compare the value befor sendong
         If nud_ParA_Geber_Motor_Untersetzung.Value <> CDbl(txt_IW_ParA_Geber_Motor_Untersetzung.Text) Then
-            Convert_Input_W(CStr(nud_ParA_Geber_Motor_Untersetzung.Text), 1, wert1, wert2)
+            Convert_Input_W(nud_ParA_Geber_Motor_Untersetzung.Text, 1, wert1, wert2)
             WriteParameterW(608, 1, wert1, wert2)
             nud_ParA_Geber_Motor_Untersetzung.BackColor = Color.White
         End If

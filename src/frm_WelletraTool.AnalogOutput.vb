@@ -29,7 +29,7 @@ Partial Public Class frm_WelletraTool
 
         ' Equal spans would divide by zero here, so both voltages become 0. If only one span is 0,
         ' the full range is 0, which gives 0 V and 10 V.
-        If CDbl(Delta_PME_Pos) - CDbl(analogpos) <> 0 Then
+        If Delta_PME_Pos - analogpos <> 0 Then
 
             ' Voltage at the min position. With the numbers above, -(20/50*10) = -4 V.
             temp_U_analog_1 = -((Val(Me.txt_IW_PME_Pos_Eingefahren.Text) - Val(Me.txt_IW_ParA_min_Pos.Text)) / (Delta_PME_Pos - analogpos) * temp_U_Full_range)
@@ -97,7 +97,7 @@ Partial Public Class frm_WelletraTool
         End If
 
 
-        If CDbl(Delta_PME_Pos) - CDbl(analogpos) <> 0 Then
+        If Delta_PME_Pos - analogpos <> 0 Then
 
 
             temp_U_analog_1 = -((Val(Me.txt_IW_PME_Pos_Eingefahren.Text) - Val(Me.txt_IW_ParA_min_Pos.Text)) / (Delta_PME_Pos - analogpos) * temp_U_Full_range)

@@ -98,8 +98,6 @@ Partial Public Class frm_WelletraTool
         nud_ParA_Bremsenwiderstand_Leistung.BackColor = System.Drawing.Color.White
         nud_ParA_Bremsenwiderstand_Leistung.Value = txt_IW_ParA_Bremsenwiderstand_Leistung.Text
 
-        Exit Sub
-L0:
     End Sub
 
 

@@ -180,10 +180,6 @@ error_handler:
         cbo_PME_Motor_Parameteridentifikation.Text = ""
         cbo_PME_Motor_Parameteridentifikation.SelectedText = txt_IW_PME_Motor_Parameteridentifikation.Text
 
-        Exit Sub
-
-error_handler:
-
     End Sub
 
     ''' <summary>

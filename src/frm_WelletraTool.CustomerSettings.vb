@@ -382,8 +382,6 @@ failed:
 
         nud_PME_Pos7.Value = txt_IW_PME_Pos7.Text
         nud_PME_Pos8.Value = txt_IW_PME_Pos8.Text
-        Exit Sub
-failed:
     End Sub
 
     Private Sub nud_PME_Range_Aout_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nud_PME_Range_Aout.ValueChanged

@@ -121,8 +121,6 @@ Partial Public Class frm_WelletraTool
             pb_Data_Transfer_right_hand.Visible = False
             All_values_read = 0
         End If
-        Exit Sub
-ende:
     End Sub
     'ReadParameterDW
     'liest Parameter von PC aus FC ein
@@ -185,25 +183,16 @@ ende:
             Dim L16 As Byte
             Dim L17 As Byte
 
-            Dim xx42 As Byte = RackAdd
+            L4 = RackAdd
             ' The address is split into high and low bytes, and &H10 is ORed into the high byte.
             ' For example, 613 gives &H12 and 101 (2 * 256 + 101).
-            Dim xx43 As Byte = Int(Adresse / 256) Or &H10
-            Dim xx44 As Byte = Adresse - (256 * Int(Adresse / 256))
-            Dim xx45 As Byte = Int(Subadresse / 256)
-            Dim xx46 As Byte = Subadresse - (256 * Int(Subadresse / 256))
-
-            Dim xx47 As Byte = 0
-            Dim xx48 As Byte = 0
-            Dim xx49 As Byte = 0
-            L4 = xx42
-            L5 = xx43
-            L6 = xx44
-            L7 = xx45
-            L8 = xx46
-            L9 = xx47
-            L10 = xx48
-            L11 = xx49
+            L5 = Int(Adresse / 256) Or &H10
+            L6 = Adresse - (256 * Int(Adresse / 256))
+            L7 = Int(Subadresse / 256)
+            L8 = Subadresse - (256 * Int(Subadresse / 256))
+            L9 = 0
+            L10 = 0
+            L11 = 0
             L12 = 0
             ' Every telegram, read or write, carries the current ControlWord and SetPoint1 bytes.
             ' A change to those bits or that setpoint reaches the drive with the next transfer of
@@ -598,13 +587,7 @@ ende:
 #End Region
 
     Private Sub sbSpeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbSpeed.ValueChanged
-        Dim value As String = Me.sbSpeed.Value
-        Dim convertedValue As Short = Me.SetPoint1.value1
-
-        ' On failure, including values outside the Short range, TryParse sets convertedValue to 0.
-        ' The prior value1 read above does not survive.
-        Short.TryParse(value, convertedValue)
-        Me.SetPoint1.value1 = convertedValue
+        Me.SetPoint1.value1 = Me.sbSpeed.Value
     End Sub
 #Region "GUI Limites"
     Private Sub tb_speed_slow_TextValidated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_speed_slow.Validated

@@ -6,7 +6,6 @@ Partial Public Class frm_WelletraTool
 
     Private Sub tab_Main_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab_Main.SelectedIndexChanged
         Dim Password_error As Boolean = False
-        Password_error = False
         If tab_Main.TabCount = 5 And tab_Main.SelectedIndex = 2 And password_level < 2 Then Password_error = True
         If tab_Main.TabCount = 6 And Not cb_Bus_Controlled.Checked And (tab_Main.SelectedIndex = 2 And password_level < 2 Or tab_Main.SelectedIndex = 5 And password_level < 8) Then Password_error = True
         If tab_Main.TabCount = 6 And cb_Bus_Controlled.Checked And (tab_Main.SelectedIndex = 2 And password_level < 2 Or tab_Main.SelectedIndex = 3 And password_level < 2) Then Password_error = True
