@@ -20,7 +20,6 @@ Partial Public Class frm_WelletraTool
         Par_lBP_2 = ""
 
 
-        ' Under Option Strict Off the read text is converted to a number for this comparison.
         ' Range and Rotation are double words at address 613, subaddresses 61 and 62.
         If nud_PME_Range_Aout.Value <> txt_IW_PME_Range_Aout.Text Then
             Convert_Input_DW(nud_PME_Range_Aout.Text, 1000, Par_hBP, Par_lBP, Par_hBP_2, Par_lBP_2)
@@ -481,8 +480,8 @@ error_handler:
         cb_Source_Controlword.SelectedIndex = cb_IW_Source_Controlword.SelectedIndex
         cb_Source_Controlword.BackColor = Color.White
 
-        ' The read text is converted implicitly. A non-number or out-of-range value stops here,
-        ' after all combos above have already been restored.
+        ' A read text that is no number or out of range stops here, after all combos above have
+        ' already been restored.
         nud_ParA_SpeicherMode_BP.Value = txt_IW_ParA_SpeicherMode_BP.Text
         nud_ParA_SpeicherMode_BP.BackColor = Color.White
 

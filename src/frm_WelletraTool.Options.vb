@@ -21,14 +21,14 @@ Partial Public Class frm_WelletraTool
 #Region "Jog"
     ' Jogging stays locked while the port is closed or before the first refresh has read the values.
     Private Sub PrepareToJog()
-        If sp_ComConnection.IsOpen = False Or All_values_read < 0.5 Then jog_mode_looked = True
+        If sp_ComConnection.IsOpen = False Or All_values_read < 0.5 Then jog_mode_locked = True
     End Sub
 
     ' As PrepareToJog, and the target position goes to the drive as position setpoint (602).
     Private Sub PrepareToJogToPresetPos()
         Dim wert1, wert2, wert3, wert4 As String
         PrepareToJog()
-        If jog_mode_looked = False Then
+        If jog_mode_locked = False Then
             Convert_Input_DW_613(Nud_Jog_Position.Value, 1000, wert1, wert2, wert3, wert4)
             WriteParameterDW(602, 0, wert1, wert2, wert3, wert4)
         End If

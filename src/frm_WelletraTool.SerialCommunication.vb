@@ -15,8 +15,7 @@ Partial Public Class frm_WelletraTool
         Try
             'Serial Port configuration and initialization
             sp_ComConnection.PortName = ComboBox_Com_Port.Text
-            ' The text is converted implicitly. A non-numeric baud rate throws and ends up in the
-            ' Catch below.
+            ' A non-numeric baud rate throws and ends up in the Catch below.
             sp_ComConnection.BaudRate = ComboBox_BaudRate.Text
             sp_ComConnection.Parity = Parity.Even
             sp_ComConnection.DataBits = 8
@@ -499,8 +498,8 @@ Partial Public Class frm_WelletraTool
         Dim button As Button = DirectCast(sender, Button)
         On Error GoTo ende
         Call PrepareToJog()
-        ' Bits are set only when jog_mode_looked is still False after PrepareToJog has run.
-        If jog_mode_looked = False Then
+        ' Bits are set only when jog_mode_locked is still False after PrepareToJog has run.
+        If jog_mode_locked = False Then
             jog_mode_active = True
             With ControlWord
                 'poll control word
@@ -555,7 +554,7 @@ ende:
         End With
         StopToJog()
         jog_mode_active = False
-        jog_mode_looked = False
+        jog_mode_locked = False
 
 
     End Sub
@@ -563,7 +562,7 @@ ende:
         Dim button As Button = DirectCast(sender, Button)
         On Error GoTo ende
         Call PrepareToJogToPresetPos()
-        If jog_mode_looked = False Then
+        If jog_mode_locked = False Then
             jog_mode_active = True
             ' Preset moves always use the slow speed and the same direction bits as left jogging.
             ' bt_jog.MouseUp is handled by JoggingButton_MouseUp.

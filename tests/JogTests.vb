@@ -5,7 +5,7 @@ Public Class JogTests
         Dim form = Harness.Start()
         Try
             Harness.Raise(form.btnJogRight, "OnMouseDown")
-            Assert.True(Harness.Member(form, "jog_mode_looked"))
+            Assert.True(Harness.Member(form, "jog_mode_locked"))
             Assert.False(Harness.Member(form, "jog_mode_active"))
             Assert.Equal(0, form.sbSpeed.Value)
         Finally
